@@ -177,6 +177,7 @@ Partial Public Class CalcForm
         Me.Controls.Add(Me.lblvalues2)
         Me.Controls.Add(Me.lblvalues1)
         Me.Menu = Me.MainMenu1
+        Me.ClientSize = New System.Drawing.Size(240, 270)
         Me.MinimizeBox = False
 
     End Sub

@@ -224,6 +224,7 @@ Partial Class frm4RFSignal
         Me.IList1.ImageSize = New System.Drawing.Size(17, 20)
         Me.Controls.Add(Me.TabControl1)
         Me.Menu = Me.MainMenu1
+        Me.ClientSize = New System.Drawing.Size(240, 270)
         Me.MinimizeBox = False
         Me.Text = "RF Signal Frequency Wavelength - EngCalc"
 

@@ -311,6 +311,7 @@ Partial Class frm4Voltdrop
         '
         Me.Controls.Add(Me.TabControl1)
         Me.Menu = Me.MainMenu1
+        Me.ClientSize = New System.Drawing.Size(240, 270)
         Me.MinimizeBox = False
         Me.Text = "Voltage Drop - EngCalc "
 

@@ -234,6 +234,7 @@ Partial Public Class frm4WireTension
         Me.IList1.ImageSize = New System.Drawing.Size(17, 20)
         Me.Controls.Add(Me.TabControl1)
         Me.Menu = Me.MainMenu1
+        Me.ClientSize = New System.Drawing.Size(240, 270)
         Me.MinimizeBox = False
         Me.Text = "Wire Tension - EngCalc "
 

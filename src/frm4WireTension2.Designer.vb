@@ -202,6 +202,7 @@ Partial Class frm4WireTension2
         Me.IList2.ImageSize = New System.Drawing.Size(41, 20)
         Me.Controls.Add(Me.TabControl1)
         Me.Menu = Me.MainMenu1
+        Me.ClientSize = New System.Drawing.Size(240, 270)
         Me.MinimizeBox = False
         Me.Text = "Wire Tension - EngCalc "
 

@@ -86,6 +86,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel2)
         Me.Menu = Me.MainMenu2
+        Me.ClientSize = New System.Drawing.Size(240, 270)
         Me.MinimizeBox = False
         Me.Text = "Main Menu - EngCalc"
 

@@ -70,9 +70,11 @@ Partial Public Class frmMain
         da = New InTheHand.Data.Adoce.AdoceDataAdapter(sqlstr, con1)
         ds = New DataSet("tbl_Category")
         da.Fill(ds, "tbl_Category")
-        cbGroup.DataSource = ds.Tables("tbl_Category")
+        ' The members are set before the source: binding picks the first group, and its handler
+        ' reads SelectedValue as the GID.
         cbGroup.DisplayMember = "GrpName"
         cbGroup.ValueMember = "GID".ToString
+        cbGroup.DataSource = ds.Tables("tbl_Category")
     End Sub
 
     Private Sub cbGroup_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbGroup.SelectedIndexChanged
@@ -90,9 +92,9 @@ Partial Public Class frmMain
         da = New InTheHand.Data.Adoce.AdoceDataAdapter(sqlstr, con1)
         ds = New DataSet("tbl_Category")
         da.Fill(ds, "tbl_Category")
-        lstMain.DataSource = ds.Tables("tbl_Category")
         lstMain.DisplayMember = "Title"
         lstMain.ValueMember = "ID".ToString
+        lstMain.DataSource = ds.Tables("tbl_Category")
         ' This prompt keeps cbGroup.Text non-empty, so the "Group is not Selected" checks in
         ' mainlaunch_Click pass after any group change.
         cbGroup.Text = "Select a Group"
@@ -114,9 +116,9 @@ Partial Public Class frmMain
             da1.Fill(ds1, "tbl_Category1")
             ' ID stays the value member, so SelectedValue now carries a tbConstMenu ID, which
             ' mainlaunch_Click looks up while flap is 5.
-            lstMain.DataSource = ds1.Tables("tbl_Category1")
             lstMain.DisplayMember = "formtitle"
             lstMain.ValueMember = "ID".ToString
+            lstMain.DataSource = ds1.Tables("tbl_Category1")
             cbGroup.Text = "Select a Group"
             Exit Sub
 
