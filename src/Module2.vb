@@ -18,9 +18,16 @@ Public Module Module2
     Public bytCntrIndex As Byte
 
     Public Sub Main()
-        Dim dataFile As String = IO.Path.Combine(Application.StartupPath, "EngCalc.sql")
+        OpenDatabase()
+        Application.Run(New frmMain)
+    End Sub
+
+    ''' <summary>
+    ''' Opens con and con1 on the data file that lies next to the program.
+    ''' </summary>
+    Public Sub OpenDatabase()
+        Dim dataFile As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Module2).Assembly.Location), "EngCalc.sql")
         con.Open(dataFile)
         con1.Open(dataFile)
-        Application.Run(New frmMain)
     End Sub
 End Module

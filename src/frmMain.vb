@@ -2018,6 +2018,9 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If flap11 = 0 Then
+            ' Application.Exit closes this form again; flap11 keeps that second close from
+            ' calling it once more.
+            flap11 = 1
             Application.Exit()
         End If
     End Sub
