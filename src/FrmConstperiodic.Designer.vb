@@ -17,6 +17,7 @@ Partial Public Class FrmConstperiodic
         Me.lblchem = New System.Windows.Forms.Label
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.DataGrid1 = New System.Windows.Forms.DataGrid
         Me.TabPage1 = New System.Windows.Forms.TabPage
         Me.cboval5 = New System.Windows.Forms.ComboBox
         Me.lblval5 = New System.Windows.Forms.Label

@@ -101,7 +101,7 @@ Partial Public Class FrmConstperiodic
                 Dim chemname As String
                 chemname = cbochem.SelectedItem.ToString
 
-                rec1.Open("select * from [dbConstMech_Prop_Non-met_SI] where Material ='" & chemname.Replace("'", "''") & "'", con)
+                rec1.Open("select * from " & tablename & " where Material ='" & chemname.Replace("'", "''") & "'", con)
                 If rec1.EOF <> True Then
                     ' This table fills cboType and cboval0 to cboval8 from fields 1 to 10. cboval9
                     ' to cboval17 stay empty.

@@ -138,7 +138,6 @@ Partial Public Class frmMain
             Dim ob2 As FrmConstperiodic
             Dim strInsertName, stringnewval As String
             Dim stringnewval1 As String
-            Dim ob3n As FrmConstperiodic
             flap11 = 1
             ' With no selection, SelectedValue is Nothing. The ToString call then throws, and the
             ' empty Catch takes over.
@@ -175,9 +174,10 @@ Partial Public Class frmMain
                         rec5.Open("select  * from " & tablename, con)
                         ' This is the single-key layout. Column 0 is the item name, columns 1 to
                         ' 14 feed lblval0..13 and cboval0..13, and the table's last row holds the
-                        ' captions rather than data.
-                        If tablename = "dbConstEmissivity" Or tablename = "dbConstInsulation" Then
-                            selection = 1
+                        ' captions rather than data. Selection 3 has FrmConstperiodic move every
+                        ' list to the row of the picked name.
+                        If tablename = "dbConstEmissivity" Or tablename = "dbConstInsulation" Or tablename = "dbConstNPS_DN" Or tablename = "dbConstDRILLSIZ" Then
+                            selection = 3
                             Dim ob7 As New FrmConstperiodic
                             ob7.Label1.Text = lblDisplay.Text
                             ob7.Panel2.Visible = True
@@ -364,16 +364,6 @@ Partial Public Class frmMain
                             Catch
                             End Try
                             ob7.Show()
-                            Exit Sub
-                        ElseIf tablename = "dbConstNPS_DN" Or tablename = "dbConstDRILLSIZ" Then
-                            selection = 3
-                            ob3n = New FrmConstperiodic
-                            ob3n.Panel2.Visible = False
-                            ob3n.cbochem.Visible = False
-                            ob3n.lblchem.Visible = False
-                            ob3n.lbltype.Visible = False
-                            ob3n.cboType.Visible = False
-                            ob3n.Show()
                             Exit Sub
                         ElseIf tablename = "dbConsGalv_Metals" Then
                             Dim oba10 As New frmHelp
