@@ -8,10 +8,7 @@ Public Class CalcFormTests
     End Sub
 
     Private Sub Type(ByVal form As CalcForm, ByVal ParamArray values() As String)
-        Dim boxes() As TextBox = {form.txtValues1, form.txtValues2, form.txtValues3, form.txtValues4}
-        For n As Integer = 0 To 3
-            boxes(n).Text = values(n)
-        Next
+        Ui.Type({form.txtValues1, form.txtValues2, form.txtValues3, form.txtValues4}, values)
     End Sub
 
     <Fact>

@@ -1,17 +1,10 @@
 Public Class Frm4NewFormTests
     Implements IDisposable
 
-    Private Const Hint As String = "To see the full value please tap on the Labels next to the Output Value with Colored Background"
     Private ReadOnly main As frmMain = StartMain()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
-    End Sub
-
-    Private Sub Type(ByVal boxes() As TextBox, ByVal ParamArray values() As String)
-        For n As Integer = 0 To values.Length - 1
-            boxes(n).Text = values(n)
-        Next
     End Sub
 
     <Fact>

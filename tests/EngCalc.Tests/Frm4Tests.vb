@@ -1,7 +1,6 @@
 Public Class Frm4Tests
     Implements IDisposable
 
-    Private Const Hint As String = "To see the full value please tap on the Labels next to the Output Value with Colored Background"
     Private ReadOnly main As frmMain = StartMain()
 
     Public Sub Dispose() Implements IDisposable.Dispose

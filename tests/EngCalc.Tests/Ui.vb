@@ -6,6 +6,8 @@ Imports System.Reflection
 ''' </summary>
 Public Module Ui
 
+    Public Const Hint As String = "To see the full value please tap on the Labels next to the Output Value with Colored Background"
+
     ''' <summary>Opens the data as Sub Main does and shows a new main window.</summary>
     Public Function StartMain() As frmMain
         Module2.OpenDatabase()
@@ -27,6 +29,13 @@ Public Module Ui
     Public Sub Click(ByVal control As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types values into boxes, in order.</summary>
+    Public Sub Type(ByVal boxes() As TextBox, ByVal ParamArray values() As String)
+        For n As Integer = 0 To values.Length - 1
+            boxes(n).Text = values(n)
+        Next
     End Sub
 
     ''' <summary>Picks the group, then the entry with that title, and launches it.</summary>
