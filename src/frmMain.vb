@@ -938,8 +938,8 @@ Partial Public Class frmMain
                 ob80.lblvalues3.Text = "Resistance (ohm)"
                 ob80.lblvalues4.Text = "Output Voltage (volt)"
                 ' Only 434, 435 and 436 leave here. Every other ID goes on to the tbMain lookup
-                ' below and also opens frmFormulaDisp1, including the IDs that open a form in the
-                ' branches further down.
+                ' below, including the IDs that open a form in the branches further down; their
+                ' rows leave Units NULL, so that lookup throws before frmFormulaDisp1 is opened.
                 Exit Sub
 
             Else
