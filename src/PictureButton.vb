@@ -30,6 +30,12 @@ Public Class PictureButton
         MyBase.OnMouseUp(e)
     End Sub
 
+    ''' <summary>A quick second press is another key press, not a double-click.</summary>
+    Protected Overrides Sub OnDoubleClick(ByVal e As EventArgs)
+        OnClick(e)
+        MyBase.OnDoubleClick(e)
+    End Sub
+
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         Dim face As Image = If(isPressed AndAlso PressedImage IsNot Nothing, PressedImage, BackgroundImage)
         If face IsNot Nothing Then e.Graphics.DrawImage(face, ClientRectangle)
