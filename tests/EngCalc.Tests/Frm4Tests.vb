@@ -13,7 +13,7 @@ Public Class Frm4Tests
 
     <Fact>
     Public Sub VoltageDropCalculatesAndClears()
-        Dim form As frm4Voltdrop = Launch(main, "Electrical Formulas", "Voltage Drop")
+        Dim form As frm4Voltdrop = Launch(main, "Electrical Formulas", "Voltage Drop Calculator")
         form.cboval0.SelectedIndex = 0
         form.cboval1.SelectedIndex = form.cboval1.FindStringExact("12 AWG")
         form.cboval2.SelectedIndex = 0
@@ -28,7 +28,7 @@ Public Class Frm4Tests
 
     <Fact>
     Public Sub CurvedWireTensionMapsTheFrictionListOfTheDataFile()
-        Dim form As frm4WireTension2 = Launch(main, "Electrical Formulas", "Wire Tension Pull for Curved")
+        Dim form As frm4WireTension2 = Launch(main, "Electrical Formulas", "Wire Tension Pull Calculator for Curved")
         Assert.Equal(93, form.cboval0.Items.Count)
         Assert.Equal({"1.00", "0.50", "0.10", "0.0001", "0.5"}, {form.cboval0.Items(0), form.cboval0.Items(50), form.cboval0.Items(90), form.cboval0.Items(91), form.cboval0.Items(92)})
         form.cboval0.SelectedIndex = 50
@@ -45,7 +45,7 @@ Public Class Frm4Tests
 
     <Fact>
     Public Sub StraightWireTensionCalculatesFromItsLists()
-        Dim form As frm4WireTension = Launch(main, "Electrical Formulas", "Wire Tension Pull for Straight")
+        Dim form As frm4WireTension = Launch(main, "Electrical Formulas", "Wire Tension Pull Calculator for Straight")
         Assert.Equal(93, form.cboval2.Items.Count)
         For Each list As ComboBox In {form.cboval0, form.cboval1, form.cboval2, form.cboval3, form.cboval4, form.cboval5}
             list.SelectedIndex = 1
@@ -59,7 +59,7 @@ Public Class Frm4Tests
 
     <Fact>
     Public Sub StraightCableTensionCalculatesFromItsLists()
-        Dim form As frm4CableTension = Launch(main, "Electrical Formulas", "Cable Tension Pull for Straight Pulls")
+        Dim form As frm4CableTension = Launch(main, "Electrical Formulas", "Cable Tension Pull Calculator for Straight Pulls")
         Assert.Equal(93, form.cboval2.Items.Count)
         For Each list As ComboBox In {form.cboval0, form.cboval1, form.cboval2, form.cboval3, form.cboval4, form.cboval5, form.cboval6, form.cboval7}
             list.SelectedIndex = 1
@@ -73,7 +73,7 @@ Public Class Frm4Tests
 
     <Fact>
     Public Sub SheaveCableTensionCalculatesFromItsLists()
-        Dim form As frm4CableTension2 = Launch(main, "Electrical Formulas", "Cable Tension Pull for Sheave")
+        Dim form As frm4CableTension2 = Launch(main, "Electrical Formulas", "Cable Tension Pull Calculator for Sheave and Sidewall Pressure")
         For Each list As ComboBox In {form.cboval0, form.cboval1, form.cboval2}
             list.SelectedIndex = 1
         Next
@@ -96,7 +96,7 @@ Public Class Frm4Tests
 
     <Fact>
     Public Sub KeypadTypesAndErasesInTheBoxLastFocused()
-        Dim form As frm4Voltdrop = Launch(main, "Electrical Formulas", "Voltage Drop")
+        Dim form As frm4Voltdrop = Launch(main, "Electrical Formulas", "Voltage Drop Calculator")
         form.txtValues0.Focus()
         Application.DoEvents()
         For Each key As PictureButton In {form.ibut3, form.ibut0, form.ibut7, form.ibacksp}

@@ -31,8 +31,8 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub PickingAnEntryShowsItsTitle()
-        main.lstMain.SelectedIndex = main.lstMain.FindStringExact("Voltage Drop")
-        Assert.Equal("Voltage Drop", main.lblDisplay.Text)
+        main.lstMain.SelectedIndex = main.lstMain.FindStringExact("Voltage Drop Calculator")
+        Assert.Equal("Voltage Drop Calculator", main.lblDisplay.Text)
         main.cbGroup.SelectedIndex = 1
         main.lstMain.SelectedIndex = main.lstMain.FindStringExact("Galvanic Series")
         Assert.Equal("Galvanic Series", main.lblDisplay.Text)
