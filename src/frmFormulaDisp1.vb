@@ -7,7 +7,12 @@ Public Class frmFormulaDisp1
     Public Sub New()
         MyBase.New()
         InitializeComponent()
+        inputs = New TextBox() {txtValues1, txtValues2, txtValues3, txtValues4, txtValues5, txtValues6, txtValues7, txtValues8}
+        outputs = New TextBox() {txtValOP1, txtValOP2, txtValOP3, txtValOP4, txtValOP5, txtValOP6, txtValOP7, txtValOP8}
     End Sub
+
+    ' The input and output boxes, in slot order.
+    Dim inputs(), outputs() As TextBox
 
     ' Read once at Load from the row Module2.value names, since later launches reuse that global.
     ' An input takes part when its caption is set and an output when its caption is set, as in
@@ -30,8 +35,6 @@ Public Class frmFormulaDisp1
     ''' expression column of that table. A blank or non-numeric input writes no output.
     ''' </summary>
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        Dim inputs() As TextBox = {txtValues1, txtValues2, txtValues3, txtValues4, txtValues5, txtValues6, txtValues7, txtValues8}
-        Dim outputs() As TextBox = {txtValOP1, txtValOP2, txtValOP3, txtValOP4, txtValOP5, txtValOP6, txtValOP7, txtValOP8}
         Dim table As New DataTable
         For n As Integer = 0 To 7
             If inputNames(n) <> "" Then
@@ -53,9 +56,9 @@ Public Class frmFormulaDisp1
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
-        For Each box As TextBox In New TextBox() {txtValues1, txtValues2, txtValues3, txtValues4, txtValues5, txtValues6, txtValues7, txtValues8, _
-                txtValOP1, txtValOP2, txtValOP3, txtValOP4, txtValOP5, txtValOP6, txtValOP7, txtValOP8}
-            box.Text = ""
+        For n As Integer = 0 To 7
+            inputs(n).Text = ""
+            outputs(n).Text = ""
         Next
     End Sub
 End Class
