@@ -931,7 +931,6 @@ Public Class CalcForm
     End Sub
 
     Private Sub CalcForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

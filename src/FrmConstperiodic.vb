@@ -445,6 +445,5 @@ Partial Public Class FrmConstperiodic
     End Sub
 
     Private Sub FrmConstperiodic_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
 End Class

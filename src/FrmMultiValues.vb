@@ -385,7 +385,6 @@ Public Class FrmMultiValues
 
 
     Private Sub FrmMultiValues_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
 
 End Class

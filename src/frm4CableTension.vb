@@ -1196,7 +1196,6 @@ Public Class frm4CableTension
     End Sub
 
     Private Sub frm4CableTension_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

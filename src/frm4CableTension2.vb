@@ -455,7 +455,6 @@ Public Class frm4CableTension2
 
 
     Private Sub frm4CableTension2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
     Dim flgip As Integer
 

@@ -374,6 +374,5 @@ Public Class frm4RFSignal
     End Sub
 
     Private Sub frm4RFSignal_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
 End Class

@@ -567,6 +567,5 @@ Public Class frm4Voltdrop
 
     End Sub
     Private Sub frm4Voltdrop_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
 End Class

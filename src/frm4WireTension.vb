@@ -1165,6 +1165,5 @@ Partial Public Class frm4WireTension
     End Sub
 
     Private Sub frm4WireTension_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
 End Class

@@ -601,6 +601,5 @@ Public Class frm4WireTension2
     End Sub
 
     Private Sub frm4WireTension2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Me.Close()
     End Sub
 End Class
