@@ -1,5 +1,5 @@
 ''' <summary>
-''' Shows one tbMain formula. The launch in frmMain fills the captions after Show; Calc evaluates
+''' Shows one tbMain formula. The launch in frmMain fills the captions before Show; Calc evaluates
 ''' the row's formulas (columns 29 to 36) with each input bound to its name (columns 13 to 20).
 ''' </summary>
 Public Class frmFormulaDisp1

@@ -129,8 +129,8 @@ Partial Public Class frmMain
     Private Sub mainlaunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mainlaunch.Click
         ' Two Try blocks share this handler. The first opens Ohm's law (ID 793) and every
         ' constant-table entry (flap = 5), and leaves with Exit Sub. The second handles tbMain
-        ' formulas. An exception in the first block is swallowed by its empty Catch, and control
-        ' then drops into the second block.
+        ' formulas. An exception in the first block is swallowed by its Catch, which ends a
+        ' constant-table launch there; otherwise control drops into the second block.
         Try
             Dim rectype As String
             Dim tab10 As String
@@ -140,7 +140,7 @@ Partial Public Class frmMain
             Dim stringnewval1 As String
             flap11 = 1
             ' With no selection, SelectedValue is Nothing. The ToString call then throws, and the
-            ' empty Catch takes over.
+            ' Catch takes over.
             value = lstMain.SelectedValue.ToString
             ' ID 793 is matched before the empty-selection and group checks. It opens frmOhmsLaw
             ' whichever list is loaded.
@@ -905,8 +905,10 @@ Partial Public Class frmMain
                 End If
             End If
         Catch
+            ' A tbConstMenu ID is no tbMain ID, so a failed constant launch goes no further.
+            If flap = 5 Then Exit Sub
         End Try
-        ' This point is reached for tbMain formulas, and also when the first block threw.
+        ' This point is reached for tbMain formulas, and also when the first block threw on one.
         flap11 = 1
         Try
             ' lblDisplay is filled by lstMain_SelectedIndexChanged and starts with the designer
@@ -1086,6 +1088,7 @@ Partial Public Class frmMain
             ' Column 37 of tbMain holds the comma-separated unit IDs for the formula. They run in
             ' slot order: the input units first, then the output units.
             strUnitsCSV = Module2.rec1.Fields(37).Value
+            rec1.Close()
             y = 1
             Z = 0
 
@@ -1114,6 +1117,7 @@ Partial Public Class frmMain
                         rec2 = New InTheHand.AdoceNet.Recordset
                         rec2.Open("Select UID,UName from tbUnits where UID = '" & Replace(strTitle, "'", "''") & "' ", con)
                         arrUnitName(Z) = rec2.Fields(1).Value
+                        rec2.Close()
                         Z = Z + 1
                         y = y + 1
                         strTitle = ""
@@ -1124,12 +1128,10 @@ Partial Public Class frmMain
                 End If
 
             End While
-            ' The display form is shown before its fields are filled. Everything below changes an
-            ' already-visible form, and an exception leaves it partly filled. All eight input and
-            ' output rows are first hidden and emptied, and a row reappears only when its caption
-            ' column is non-empty.
+            ' The display form is shown only once its fields are filled, so an exception leaves no
+            ' partly filled form on screen. All eight input and output rows are first hidden and
+            ' emptied, and a row reappears only when its caption column is non-empty.
             Dim ob As New frmFormulaDisp1
-            ob.Show()
 
             rec3 = New InTheHand.AdoceNet.Recordset
             ' rec3 rereads the same tbMain row as rec1 above. Columns 2, 3, 5 to 12 and 21 to 28
@@ -1139,8 +1141,7 @@ Partial Public Class frmMain
             ' strCounter is this formula's input count from column 3, and it marks where the
             ' output units begin in arrUnitName.
             strCounter = rec3.Fields(3).Value
-            ' strformName changes from "a" to "b", and lngColNo is zeroed, only after
-            ' frmFormulaDisp1 has been shown. Its Load therefore sees the earlier values.
+            ' strformName changes from "a" to "b", and lngColNo is zeroed.
             strformName = "b"
             lngColNo = 0
             ob.lblTitle.Text = rec3.Fields(2).Value
@@ -1287,6 +1288,9 @@ Partial Public Class frmMain
                 ob.bunit5.Visible = True
             End If
             If rec3.Fields(10).Value.ToString <> Nothing Then
+                If Len(Trim(rec3.Fields(10).Value)) > 25 And Len(Trim(rec3.Fields(10).Value)) < 50 Then
+                    ob.lblValues6.Height = 28
+                End If
                 ob.lblValues6.Text = rec3.Fields(10).Value & " (" & arrUnitName(5) & ")"
                 ob.lblValues6.Visible = True
                 ob.txtValues6.Visible = True
@@ -1357,16 +1361,17 @@ Partial Public Class frmMain
                 ob.lblValO8.Visible = True
                 ob.txtValOP8.Visible = True
             End If
+            rec3.Close()
+            ob.Show()
+        Catch
 
-
-            ' The unit arrays are cleared after every launch, so slots skipped by "9999" entries
-            ' start empty next time. This loop writes indexes 0 to 16.
+        Finally
+            ' The unit arrays are cleared after every launch, failed ones included, so slots
+            ' skipped by "9999" entries start empty next time. This loop writes indexes 0 to 16.
             For Z = 0 To 16
                 arrUnitName(Z) = Nothing
                 arrUnitID(Z) = 0
             Next Z
-        Catch
-
         End Try
     End Sub
     ''' <summary>
@@ -1408,6 +1413,8 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub lstMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstMain.SelectedIndexChanged
         Dim str10 As String
+        ' A list rebound to no rows has no selected value and no title to show.
+        If lstMain.SelectedValue Is Nothing Then Exit Sub
         str10 = lstMain.SelectedValue.ToString
         If flap = 5 Then
             rec1 = New InTheHand.AdoceNet.Recordset
