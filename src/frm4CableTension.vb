@@ -82,6 +82,7 @@ Public Class frm4CableTension
             cboval2.Items.Add(rec7.Fields(0).Value)
             rec7.MoveNext()
         Loop
+        rec7.Close()
 
         ' Index 0 is "1.0001" and index 1 is "1.00". From index 1 on, the value used is the shown
         ' multiplier minus one, so "1.10" at index 11 becomes 0.10.
@@ -448,7 +449,7 @@ Public Class frm4CableTension
         If CDbl(Vwire) = 0 Then
             dCMA = 1620
         ElseIf CDbl(Vwire) = 1 Then
-            dCMA = 2560
+            dCMA = 2580
         ElseIf CDbl(Vwire) = 2 Then
             dCMA = 4110
         ElseIf CDbl(Vwire) = 3 Then

@@ -179,7 +179,7 @@ Public Class frm4Voltdrop
             ' also shown as "cma of conductor".
             slen = 1620
         ElseIf s = 1 Then
-            slen = 2560
+            slen = 2580
         ElseIf s = 2 Then
             slen = 4110
         ElseIf s = 3 Then

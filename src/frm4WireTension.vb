@@ -189,6 +189,7 @@ Partial Public Class frm4WireTension
             cboval2.Items.Add(rec7.Fields(0).Value)
             rec7.MoveNext()
         Loop
+        rec7.Close()
 
         '************************ weight multiplier ************************
         cboval3.Items.Add("1.0001")
@@ -461,7 +462,7 @@ Partial Public Class frm4WireTension
         If Vwire = 0 Then
             Kval1 = 1620  '18 awg
         ElseIf Vwire = 1 Then
-            Kval1 = 2560  '16 awg
+            Kval1 = 2580  '16 awg
         ElseIf Vwire = 2 Then
             Kval1 = 4110  '14 awg
         ElseIf Vwire = 3 Then

@@ -116,6 +116,7 @@ Public Class frm4WireTension2
             cboval0.Items.Add(rec7.Fields(0).Value)
             rec7.MoveNext()
         Loop
+        rec7.Close()
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
