@@ -262,11 +262,13 @@ Public Class CalcForm
         Dim varVal As String
         bytCntrIndex1 = 1
         varVal = "0123456789.-"
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(varVal, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     ''' <summary>
@@ -302,11 +304,13 @@ Public Class CalcForm
         Dim varVal As String
         bytCntrIndex1 = 3
         varVal = "0123456789.-"
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(varVal, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     Private Sub txtValues4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtValues4.TextChanged
@@ -327,11 +331,13 @@ Public Class CalcForm
 
         bytCntrIndex1 = 4
         varVal = "0123456789.-"
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(varVal, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
 

@@ -915,8 +915,12 @@ Public Class frm4CableTension
         ' makes the maximum pulling length 0/0.
         dNumConduct = cboval4.SelectedIndex + 1
 
-        ' Empty or non-numeric text makes CDbl throw here, before any output box is updated. A
-        ' negative length is accepted and flips the sign of the pulling tension.
+        ' Empty or non-numeric text stops Calc with a message, before any output box is updated.
+        ' A negative length is accepted and flips the sign of the pulling tension.
+        If Not IsNumeric(txtValues0.Text) Then
+            MsgBox("Please enter the length as a number", MsgBoxStyle.Information, "EngCalc- Bluefield Labs")
+            Exit Sub
+        End If
         dLength = CDbl(txtValues0.Text)
 
         ' The sign decides whether the weight multiplier raises or lowers the weight. With nothing
@@ -1169,11 +1173,13 @@ Public Class frm4CableTension
     Private Sub txtValues0_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtValues0.KeyPress
         bytCntrIndex1 = 1
         Dim valid As String = "0123456789.-"
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(valid, Chr(CInt(KeyAscii))) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     ''' <summary>

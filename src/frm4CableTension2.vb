@@ -233,8 +233,11 @@ Public Class frm4CableTension2
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Dim ival0, cbval0, cbval1, cbval2, valOP0, valOP1, valOP2 As Double
-        ' CDbl throws on empty or non-numeric text, so Calc needs a value typed into txtValues0
-        ' first.
+        ' Calc needs a number typed into txtValues0 and a sheave diameter picked first.
+        If Not IsNumeric(txtValues0.Text) Or cboval1.SelectedIndex < 0 Then
+            MsgBox("Please enter a number and pick a sheave diameter", MsgBoxStyle.Information, "EngCalc- Example Tech")
+            Exit Sub
+        End If
         ival0 = CDbl(txtValues0.Text)
         ' The selected index is kept as text and compared as a number. Each index must line up
         ' with the order of the items added in Load. With no selection (-1) no branch matches and
@@ -264,9 +267,7 @@ Public Class frm4CableTension2
             cbval0 = 300
         End If
 
-        ' This relies on cboval1 holding "1" to "100" in order, so index 0 means 1 in. With no
-        ' selection the index is -1, the diameter becomes 0, and the Double division above gives a
-        ' non-finite value instead of an exception.
+        ' This relies on cboval1 holding "1" to "100" in order, so index 0 means 1 in.
         cbval1 = (cboval1.SelectedIndex + 1)
         Vwire = (cboval2.SelectedIndex())
         ' As with cboval0, this index must follow the item order in Load. With no selection the
@@ -418,11 +419,13 @@ Public Class frm4CableTension2
         bytCntrIndex1 = 1
         Dim valFilter2 As String
         valFilter2 = "0123456789.-"
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(valFilter2, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
 
     End Sub
     ''' <summary>

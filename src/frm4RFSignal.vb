@@ -252,9 +252,11 @@ Public Class frm4RFSignal
         bytCntrIndex1 = 1
         Dim valcheck As String
         valcheck = "0123456789.-"
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(valcheck, Chr(KeyAscii)) = 0 Then KeyAscii = 0
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
 
@@ -276,8 +278,9 @@ Public Class frm4RFSignal
     ''' MHz: 984 / 146 = 6.740 ft = 80.88 in = 2.0548 m, shown as 2 and 2.05.
     ''' </summary>
     Private Sub FullWaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FullWaveButton.Click
-        ' Implicit string-to-Double conversion: an empty or non-numeric entry throws
-        ' InvalidCastException before any box changes, and 0 gives Infinity rather than an error.
+        ' An empty or non-numeric entry gives a message and changes no box; 0 gives Infinity
+        ' rather than an error.
+        If Not FrequencyEntered() Then Exit Sub
         freq = txtValues0.Text
         ' fbi is always the full wavelength in inches, so the meter band boxes show the same value
         ' whichever fraction button is pressed.
@@ -303,6 +306,7 @@ Public Class frm4RFSignal
     ''' For 146 MHz a quarter wave is 246 / 146 * 12 / 39.36 = 0.5137 m, shown as 0.51.
     ''' </summary>
     Private Sub ThreeQuarterWaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThreeQuarterWaveButton.Click
+        If Not FrequencyEntered() Then Exit Sub
         freq = txtValues0.Text
         fbi = (984 / freq) * 12
         txtValOP2.Text = txtValues0.Text
@@ -319,6 +323,7 @@ Public Class frm4RFSignal
     End Sub
 
     Private Sub FiveEighthsWaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FiveEighthsWaveButton.Click
+        If Not FrequencyEntered() Then Exit Sub
         freq = txtValues0.Text
         fbi = (984 / freq) * 12
         txtValOP2.Text = txtValues0.Text
@@ -334,6 +339,7 @@ Public Class frm4RFSignal
     End Sub
 
     Private Sub HalfWaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HalfWaveButton.Click
+        If Not FrequencyEntered() Then Exit Sub
         freq = txtValues0.Text
         fbi = (984 / freq) * 12
 
@@ -350,6 +356,7 @@ Public Class frm4RFSignal
     End Sub
 
     Private Sub QuarterWaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuarterWaveButton.Click
+        If Not FrequencyEntered() Then Exit Sub
         freq = txtValues0.Text
         fbi = (984 / freq) * 12
         txtValOP2.Text = txtValues0.Text
@@ -363,6 +370,15 @@ Public Class frm4RFSignal
         If TabControl1.SelectedIndex = 0 Then MsgBox("To see the full value please tap on the Labels next to the Output Value with Colored Background", , "EngCalc- CYVELOR Tech")
         TabControl1.SelectedIndex = 1
     End Sub
+
+    ''' <summary>
+    ''' Returns True when the frequency box holds a number; otherwise says so and returns False.
+    ''' </summary>
+    Private Function FrequencyEntered() As Boolean
+        If IsNumeric(txtValues0.Text) Then Return True
+        MsgBox("Please enter the frequency as a number", MsgBoxStyle.Information, "EngCalc- CYVELOR Tech")
+        Return False
+    End Function
 
     Private Sub cmdNumPad0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

@@ -161,8 +161,8 @@ Public Class frm4Voltdrop
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         ' m, s and p are Strings holding the selected index. Each "= n" test converts back to
-        ' a number. With nothing selected the index is -1, no branch matches, and that value
-        ' stays 0.
+        ' a number. With nothing selected the index is -1, no branch matches, and Calc stops
+        ' with a message below.
         Dim amp, slen, vd, vdp, ls, v, k, ka As Double
         Dim m, s, p As String
         m = cboval0.SelectedIndex
@@ -331,14 +331,17 @@ Public Class frm4Voltdrop
             v = 48
 
         End If
-        ' CDbl throws on empty or non-numeric text. Nothing here catches it, so Calc with a
-        ' blank length or load stops before any output is written.
+        ' A blank or non-numeric length or load, or a list left unpicked, stops Calc with a
+        ' message before any output is written.
+        If Not (IsNumeric(txtValues0.Text) And IsNumeric(txtValues1.Text)) Or m = -1 Or s = -1 Or p = -1 Then
+            MsgBox("Please enter a number in every input box and pick from every list", MsgBoxStyle.Information, "EngCalc- Contoso Labs")
+            Exit Sub
+        End If
         ls = CDbl(txtValues0.Text)
         amp = CDbl(txtValues1.Text)
 
         ' The two factors of 10 cancel, so this is 2*ka*L*I*k/area. Example: copper, 12 AWG
-        ' (6530), 120 V 1-phase, 100 ft, 20 A gives 2*12.5*100*20*1/6530 ≈ 7.66 V. If ka or
-        ' slen stayed 0, the Double division gives NaN or Infinity instead of raising.
+        ' (6530), 120 V 1-phase, 100 ft, 20 A gives 2*12.5*100*20*1/6530 ≈ 7.66 V.
         vd = (2 * ka * ls * amp * k * 10) / (slen * 10)
         ' The Double is converted to text at full precision, which is often wider than the
         ' box. That is why the GotFocus handlers below repeat the value in lblTitle.
@@ -450,7 +453,7 @@ Public Class frm4Voltdrop
     ''' <summary>
     ''' The loop runs exactly once. It appends the key's character to the box selected by
     ''' bytCntrIndex1. There is no check on the number's format, so repeated '.' characters are
-    ''' accepted here and only fail later in CDbl.
+    ''' accepted here and only refused when Calc is pressed.
     ''' </summary>
     Private Function NumDisplay(ByVal strNV As String)
         For I = bytCntrIndex1 To bytCntrIndex1
@@ -524,11 +527,13 @@ Public Class frm4Voltdrop
 
         strPERbNo = "0123456789.-"
 
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(strPERbNo, (Chr(KeyAscii))) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     Private Sub txtValues1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValues1.TextChanged

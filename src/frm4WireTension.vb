@@ -933,8 +933,12 @@ Partial Public Class frm4WireTension
 
         Kval4 = cboval4.SelectedIndex + 1
 
-        ' The text is converted to Double implicitly. An empty or non-numeric length throws
-        ' InvalidCastException here, before any output box is written.
+        ' The text is converted to Double implicitly. An empty or non-numeric length stops Calc
+        ' with a message here, before any output box is written.
+        If Not IsNumeric(txtValues0.Text) Then
+            MsgBox("Please enter the length as a number", MsgBoxStyle.Information, "EngCalc- Northwind Tools")
+            Exit Sub
+        End If
         Kval7 = txtValues0.Text   ' Length
 
         Vwire = cboval5.SelectedIndex
@@ -1146,11 +1150,13 @@ Partial Public Class frm4WireTension
         bytCntrIndex1 = 1
         Dim strxx As String = "0123456789.-"
 
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(strxx, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     ''' <summary>

@@ -319,9 +319,13 @@ Public Class frm4WireTension2
 
         Dim Pretension, MuRad, RadBendRad, RadBendIn, AngOfArc, Tend, TensionEnd, PreTen, SidePressureLb As Double
 
-        ' Each box is converted to Double on assignment. Empty or non-numeric text throws here,
-        ' and nothing in this method catches it. The feed-end box (txtValues0) feeds the
-        ' exponential term; the pulling-end box (txtValues3) is only added.
+        ' Each box is converted to Double on assignment, so empty or non-numeric text stops Calc
+        ' with a message first. The feed-end box (txtValues0) feeds the exponential term; the
+        ' pulling-end box (txtValues3) is only added.
+        If Not (IsNumeric(txtValues0.Text) And IsNumeric(txtValues1.Text) And IsNumeric(txtValues2.Text) And IsNumeric(txtValues3.Text)) Then
+            MsgBox("Please enter a number in every input box", MsgBoxStyle.Information, "EngCalc- CYVELOR Tech")
+            Exit Sub
+        End If
         Tend = txtValues0.Text
         AngOfArc = txtValues1.Text
         RadBendIn = txtValues2.Text
@@ -514,11 +518,13 @@ Public Class frm4WireTension2
         bytCntrIndex1 = 1
         Dim ValidChars As String = "0123456789.-"
 
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(ValidChars, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     ''' <summary>
@@ -553,11 +559,13 @@ Public Class frm4WireTension2
         bytCntrIndex1 = 3
         Dim ValidChars As String = "0123456789.-"
 
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(ValidChars, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     Private Sub txtValues3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtValues3.TextChanged
@@ -576,11 +584,13 @@ Public Class frm4WireTension2
         bytCntrIndex1 = 4
         Dim ValidChars As String = "0123456789.-"
 
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
             If InStr(ValidChars, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click

@@ -24,6 +24,8 @@ Public Class Frm4Tests
         Assert.Equal(6.3808, CDbl(form.txtValOP3.Text), 3)
         form.MenuItem3.PerformClick()
         Assert.All({form.txtValues0, form.txtValues1, form.txtValOP0, form.txtValOP3}, Sub(box) Assert.Equal("", box.Text))
+        Assert.Equal("Please enter a number in every input box and pick from every list", MessageOf(Sub() form.MenuItem1.PerformClick()))
+        Assert.Equal("", form.txtValOP0.Text)
     End Sub
 
     <Fact>
@@ -41,6 +43,10 @@ Public Class Frm4Tests
         Assert.Equal(600, CDbl(form.txtValOP2.Text))
         form.MenuItem3.PerformClick()
         Assert.Equal("", form.txtValOP0.Text)
+        form.txtValues2.Text = ""
+        Assert.Equal("Please enter a number in every input box", MessageOf(Sub() form.MenuItem1.PerformClick()))
+        Assert.Equal("", form.txtValOP0.Text)
+        Assert.False(Takes(form.txtValues0, "a"c))
     End Sub
 
     <Fact>
@@ -54,6 +60,8 @@ Public Class Frm4Tests
         MessageOf(Sub() form.MenuItem1.PerformClick())
         AssertFilled(form.txtValOP0, form.txtValOP1, form.txtValOP2, form.txtValOP3, form.txtValOP4)
         form.MenuItem3.PerformClick()
+        Assert.Equal("", form.txtValOP0.Text)
+        Assert.Equal("Please enter the length as a number", MessageOf(Sub() form.MenuItem1.PerformClick()))
         Assert.Equal("", form.txtValOP0.Text)
     End Sub
 
@@ -69,6 +77,8 @@ Public Class Frm4Tests
         AssertFilled(form.txtValOP0, form.txtValOP1, form.txtValOP2, form.txtValOP3, form.txtValOP4, form.txtValOP5)
         form.MenuItem3.PerformClick()
         Assert.Equal("", form.txtValOP0.Text)
+        Assert.Equal("Please enter the length as a number", MessageOf(Sub() form.MenuItem1.PerformClick()))
+        Assert.Equal("", form.txtValOP0.Text)
     End Sub
 
     <Fact>
@@ -82,6 +92,9 @@ Public Class Frm4Tests
         AssertFilled(form.txtValOP0, form.txtValOP1, form.txtValOP2)
         form.MenuItem3.PerformClick()
         Assert.Equal("", form.txtValOP0.Text)
+        Assert.Equal("Please enter a number and pick a sheave diameter", MessageOf(Sub() form.MenuItem1.PerformClick()))
+        Assert.Equal("", form.txtValOP0.Text)
+        Assert.False(Takes(form.txtValues0, "a"c))
     End Sub
 
     <Fact>
@@ -92,6 +105,11 @@ Public Class Frm4Tests
         Assert.Equal("0.51", form.txtValOP4.Text)
         form.MenuItem3.PerformClick()
         Assert.Equal("", form.txtValOP4.Text)
+        form.TabControl1.SelectedIndex = 0
+        Assert.Equal("Please enter the frequency as a number", MessageOf(Sub() form.FullWaveButton.PerformClick()))
+        Assert.Equal("", form.txtValOP4.Text)
+        Assert.False(Takes(form.txtValues0, "a"c))
+        Assert.True(Takes(form.txtValues0, "5"c))
     End Sub
 
     <Fact>

@@ -31,6 +31,13 @@ Public Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Presses a key in a box as the keyboard does, through its OnKeyPress; True when the box takes it.</summary>
+    Public Function Takes(ByVal box As TextBox, ByVal key As Char) As Boolean
+        Dim e As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {e})
+        Return Not e.Handled
+    End Function
+
     ''' <summary>Types values into boxes, in order.</summary>
     Public Sub Type(ByVal boxes() As TextBox, ByVal ParamArray values() As String)
         For n As Integer = 0 To values.Length - 1
