@@ -242,41 +242,41 @@ Public Class frm4CableTension2
         ' The selected index is kept as text and compared as a number. Each index must line up
         ' with the order of the items added in Load. With no selection (-1) no branch matches and
         ' the adder stays 0.
-        Vwire = (cboval0.SelectedIndex())
-        If CDbl(Vwire) = 0 Then
+        Vwire = cboval0.SelectedIndex
+        If Vwire = 0 Then
             cbval0 = 50
-        ElseIf CDbl(Vwire) = 1 Then
+        ElseIf Vwire = 1 Then
             cbval0 = 75
-        ElseIf CDbl(Vwire) = 2 Then
+        ElseIf Vwire = 2 Then
             cbval0 = 100
-        ElseIf CDbl(Vwire) = 3 Then
+        ElseIf Vwire = 3 Then
             cbval0 = 125
-        ElseIf CDbl(Vwire) = 4 Then
+        ElseIf Vwire = 4 Then
             cbval0 = 150
-        ElseIf CDbl(Vwire) = 5 Then
+        ElseIf Vwire = 5 Then
             cbval0 = 175
-        ElseIf CDbl(Vwire) = 6 Then
+        ElseIf Vwire = 6 Then
             cbval0 = 200
-        ElseIf CDbl(Vwire) = 7 Then
+        ElseIf Vwire = 7 Then
             cbval0 = 225
-        ElseIf CDbl(Vwire) = 8 Then
+        ElseIf Vwire = 8 Then
             cbval0 = 250
-        ElseIf CDbl(Vwire) = 9 Then
+        ElseIf Vwire = 9 Then
             cbval0 = 275
-        ElseIf CDbl(Vwire) = 10 Then
+        ElseIf Vwire = 10 Then
             cbval0 = 300
         End If
 
         ' This relies on cboval1 holding "1" to "100" in order, so index 0 means 1 in.
         cbval1 = (cboval1.SelectedIndex + 1)
-        Vwire = (cboval2.SelectedIndex())
+        Vwire = cboval2.SelectedIndex
         ' As with cboval0, this index must follow the item order in Load. With no selection the
         ' multiplier stays 0.
-        If CDbl(Vwire) = 0 Then
+        If Vwire = 0 Then
             cbval2 = 300
-        ElseIf CDbl(Vwire) = 1 Then
+        ElseIf Vwire = 1 Then
             cbval2 = 500
-        ElseIf CDbl(Vwire) = 2 Then
+        ElseIf Vwire = 2 Then
             cbval2 = 1000
         End If
 
