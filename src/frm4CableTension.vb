@@ -408,31 +408,30 @@ Public Class frm4CableTension
         Dim dNumConduct As Double
         Dim dLength As Double
         Dim dAddSubWgt As Double
-        Dim dAngINcline As Double
+        Dim dAngIncline As Double
         Dim dIncUpDown As Double
 
         Dim dReelTension As Double
         Dim dPullTension As Double
         Dim dMaxPullLength As Double
-        Dim pcoIdentify As Double
+        Dim dMatDensity As Double
 
-        Dim doubletemp1 As Double
-        Dim doubletemp2 As Double
-        Dim doubletemp3 As Double
-        Dim doubletemp4 As Double
-        Dim doubletemp5 As Double
-        Dim doubletemp6 As Double
+        Dim dAngRad As Double
+        Dim dInclineFactor As Double
+        Dim dWeightPerFoot As Double
+        Dim dMaxPullTension As Double
+        Dim dAreaSqIn As Double
 
         ' The index is kept as text and compared as a number. With no material chosen the index
-        ' is -1 and no branch matches. pcoIdentify and dConDen then stay 0, which gives zero
+        ' is -1 and no branch matches. dMatDensity and dConDen then stay 0, which gives zero
         ' weight and zero maximum tension.
         Vwire = cboval0.SelectedIndex
         If Vwire = 0 Then
-            ' pcoIdentify multiplies the conductor volume in cubic inches per foot in the weight
+            ' dMatDensity multiplies the conductor volume in cubic inches per foot in the weight
             ' formula, so it acts as the weight of one cubic inch of the chosen material.
-            pcoIdentify = 0.321
+            dMatDensity = 0.321
         ElseIf Vwire = 1 Then
-            pcoIdentify = 0.1
+            dMatDensity = 0.1
         End If
 
         Vwire = cboval0.SelectedIndex
@@ -935,10 +934,10 @@ Public Class frm4CableTension
 
         ' The index equals the degree value. With nothing chosen it is -1, which is used as minus
         ' one degree.
-        dAngINcline = cboval6.SelectedIndex
+        dAngIncline = cboval6.SelectedIndex
 
         'Deg to Rad-----------------
-        doubletemp1 = dAngINcline / 57.29577951308
+        dAngRad = dAngIncline / 57.29577951308
         ' The line above turns degrees into radians by dividing by 180/π. With no direction
         ' chosen, dIncUpDown stays 0 and the pulling tension comes out 0.
         Vwire = cboval7.SelectedIndex
@@ -950,65 +949,62 @@ Public Class frm4CableTension
 
         '**********************
         '**Circular mil area***
-        doubletemp2 = dCMA
+        txtValOP0.Text = dCMA
         '**********************
-
-
-        txtValOP0.Text = doubletemp2
 
         ' This is sin θ + s·μ·cos θ, with s = +1 up and -1 down. Pulling tension below is s ×
         ' length × weight per foot × this value. Up gives W·L·(sin θ + μ cos θ) and down gives
         ' W·L·(μ cos θ − sin θ). For 100 ft at 0.0593 per foot, 0 degrees and μ 0.5, the result is
         ' about 2.96 either way.
-        doubletemp3 = System.Math.Sin(doubletemp1) + (dIncUpDown * dFricCof) * System.Math.Cos(doubletemp1)
+        dInclineFactor = System.Math.Sin(dAngRad) + (dIncUpDown * dFricCof) * System.Math.Cos(dAngRad)
 
         ' dNWeight is the fraction added to or taken from the base weight: "1.10" with Add gives
         ' 1.10 times, with Subtract 0.90 times. The base weight is 7.854E-07 × CMA (π/4 × 10^-6
-        ' square inch per circular mil) × conductors × 12 in/ft × pcoIdentify. Three 12 AWG copper
+        ' square inch per circular mil) × conductors × 12 in/ft × dMatDensity. Three 12 AWG copper
         ' conductors give 0.0051287 × 3 × 12 × 0.321 ≈ 0.0593.
         dNWeight = dWgtMul * dAddSubWgt
         '**********************
         '**Total Weight of one foot of wire(s)***
-        doubletemp4 = ((7.854E-07 * dCMA) * dNumConduct * 12 * pcoIdentify) + dNWeight * ((7.854E-07 * dCMA) * dNumConduct * 12 * pcoIdentify)
+        dWeightPerFoot = ((7.854E-07 * dCMA) * dNumConduct * 12 * dMatDensity) + dNWeight * ((7.854E-07 * dCMA) * dNumConduct * 12 * dMatDensity)
         '**********************
 
-        txtValOP1.Text = doubletemp4
+        txtValOP1.Text = dWeightPerFoot
 
         ' From four conductors on, the maximum tension is cut by 20 percent. Three 12 AWG copper
         ' give 6530 × 0.008 × 3 = 156.72, and four give 208.96 × 0.8 = 167.17.
         If dNumConduct < 4 Then
             '**********************
             '**Maximum Pulling Tension Formula 1***
-            doubletemp5 = dCMA * dConDen * dNumConduct
+            dMaxPullTension = dCMA * dConDen * dNumConduct
             '**********************
         Else
             '**********************
             '**Maximum Pulling Tension Formula 2***
-            doubletemp5 = (dCMA * dConDen * dNumConduct) - (0.2 * (dCMA * dConDen * dNumConduct))
+            dMaxPullTension = (dCMA * dConDen * dNumConduct) - (0.2 * (dCMA * dConDen * dNumConduct))
             '**********************
         End If
         ' Output boxes pair with labels by screen position, not by number: txtValOP2 sits beside
         ' Maximum Pulling Tension, txtValOP4 beside Reel Tension and txtValOP5 beside Pulling
         ' Tension.
-        txtValOP2.Text = doubletemp5
+        txtValOP2.Text = dMaxPullTension
 
         ' The maximum length below divides the Formula 1 tension (without the 20 percent cut) by
         ' the unmultiplied weight per foot times friction. Area and count cancel, so only material
         ' and friction matter: copper at μ 0.5 gives 0.008 / (9.4248E-06 × 0.321 × 0.5) ≈ 5289. A
         ' zero friction, material or count makes a Double division by zero, which gives Infinity
         ' or NaN rather than an error.
-        doubletemp6 = 7.854E-07 * dCMA
+        dAreaSqIn = 7.854E-07 * dCMA
 
         '**********************
         '**Maximum Pulling Length ***
-        dMaxPullLength = (dCMA * dConDen * dNumConduct) / ((doubletemp6 * 12 * dNumConduct * pcoIdentify) * dFricCof)
+        dMaxPullLength = (dCMA * dConDen * dNumConduct) / ((dAreaSqIn * 12 * dNumConduct * dMatDensity) * dFricCof)
         '**********************
 
         txtValOP3.Text = dMaxPullLength
 
         '**********************
         '**Pulling Tension***
-        dPullTension = dIncUpDown * (dLength * doubletemp4) * doubletemp3
+        dPullTension = dIncUpDown * (dLength * dWeightPerFoot) * dInclineFactor
         '**********************
 
         txtValOP5.Text = dPullTension
@@ -1016,7 +1012,7 @@ Public Class frm4CableTension
 
         '**********************
         '**Reel Tension***
-        dReelTension = doubletemp4 * 25
+        dReelTension = dWeightPerFoot * 25
         '**********************
 
         txtValOP4.Text = dReelTension
