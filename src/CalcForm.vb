@@ -124,7 +124,7 @@ Public Class CalcForm
 
     Dim flag As Integer
 
-    Private flap11 As String = CStr(0)
+    Private flap11 As String = 0
 
     Dim hp As New frmHelp
 

@@ -54,21 +54,21 @@ Public Class FrmMultiValues
     ''' </summary>
     Public Sub func()
         Try
-            ' CInt turns "-1" back into -1, which sets the box to no selection instead of failing.
-            cbval0.SelectedIndex = CInt(index)
-            cbval1.SelectedIndex = CInt(index)
-            cbval2.SelectedIndex = CInt(index)
-            cbval3.SelectedIndex = CInt(index)
-            cbval4.SelectedIndex = CInt(index)
-            cbval5.SelectedIndex = CInt(index)
-            cbval6.SelectedIndex = CInt(index)
-            cbval7.SelectedIndex = CInt(index)
-            cbval8.SelectedIndex = CInt(index)
-            cbval9.SelectedIndex = CInt(index)
-            cbval10.SelectedIndex = CInt(index)
-            cbval11.SelectedIndex = CInt(index)
-            cbval12.SelectedIndex = CInt(index)
-            cbval13.SelectedIndex = CInt(index)
+            ' "-1" turns back into -1, which sets the box to no selection instead of failing.
+            cbval0.SelectedIndex = index
+            cbval1.SelectedIndex = index
+            cbval2.SelectedIndex = index
+            cbval3.SelectedIndex = index
+            cbval4.SelectedIndex = index
+            cbval5.SelectedIndex = index
+            cbval6.SelectedIndex = index
+            cbval7.SelectedIndex = index
+            cbval8.SelectedIndex = index
+            cbval9.SelectedIndex = index
+            cbval10.SelectedIndex = index
+            cbval11.SelectedIndex = index
+            cbval12.SelectedIndex = index
+            cbval13.SelectedIndex = index
         Catch
 
         End Try

@@ -15,7 +15,7 @@ Public Class frm4CableTension
     Dim piMenuLeft As Double
     Dim piMenuTop As Double
     Dim flgip As Integer
-    Dim flap11 As String = CStr(0)
+    Dim flap11 As String = 0
     Dim hp As frmHelp = New frmHelp
 
 #Region " Windows Form Designer generated code "
@@ -1159,7 +1159,7 @@ Public Class frm4CableTension
         bytCntrIndex1 = 1
         Dim valid As String = "0123456789.-"
         If KeyAscii > 26 Then
-            If InStr(valid, Chr(CInt(KeyAscii))) = 0 Then
+            If InStr(valid, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
 
@@ -1171,7 +1171,7 @@ Public Class frm4CableTension
         Dim valid As String = "0123456789.-"
         KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
-            If InStr(valid, Chr(CInt(KeyAscii))) = 0 Then
+            If InStr(valid, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
@@ -1193,7 +1193,7 @@ Public Class frm4CableTension
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = CStr(1)
+        flap11 = 1
         hp.Show()
 
     End Sub

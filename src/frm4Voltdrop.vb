@@ -514,7 +514,7 @@ Public Class frm4Voltdrop
         Dim strPERbNo As String
         strPERbNo = "0123456789.-"
         If KeyAscii > 26 Then
-            If InStr(strPERbNo, (Chr(KeyAscii))) = 0 Then
+            If InStr(strPERbNo, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
@@ -529,7 +529,7 @@ Public Class frm4Voltdrop
 
         KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
-            If InStr(strPERbNo, (Chr(KeyAscii))) = 0 Then
+            If InStr(strPERbNo, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
@@ -543,7 +543,7 @@ Public Class frm4Voltdrop
         Dim strPERbNo As String
         strPERbNo = "0123456789.-"
         If KeyAscii > 26 Then
-            If InStr(strPERbNo, (Chr(KeyAscii))) = 0 Then
+            If InStr(strPERbNo, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If

@@ -956,7 +956,7 @@ Partial Public Class frm4WireTension
         valOp0 = Kval1
         ' Results are assigned unformatted, so the full Double text lands in boxes too narrow to
         ' show it. The GotFocus handlers below repeat the value in the title box.
-        txtValOP0.Text = CType(valOp0, Double)
+        txtValOP0.Text = valOp0
         valOp6 = Kval3 * Kval5
         ' Weight per foot. 0.0000007854 (π/4 millionths) turns circular mils into square inches,
         ' 12 gives cubic inches per foot, and Kval0 turns that into pounds. The second term adds
@@ -964,7 +964,7 @@ Partial Public Class frm4WireTension
         ' 0.0000007854 × 12 × 0.321 ≈ 0.6402 lb/ft. With 1.25 and Add it is ≈ 0.8002, with
         ' Subtract ≈ 0.4801.
         valOp1 = (0.0000007854 * Kval1 * Kval4 * 12 * Kval0) + valOp6 * (0.0000007854 * Kval1 * Kval4 * 12 * Kval0)
-        txtValOP1.Text = CType(valOp1, Double)  'Total Weight of one foot of wire(s) 
+        txtValOP1.Text = valOp1  'Total Weight of one foot of wire(s) 
         ' Four or more conductors take 20% off the tension. For 4/0 copper, 3 conductors give
         ' 211600 × 0.008 × 3 = 5078.4 lb, while 4 give 6771.2 − 1354.24 = 5416.96 lb.
         If Kval4 < 4 Then
@@ -972,7 +972,7 @@ Partial Public Class frm4WireTension
         Else
             valOp2 = Kval1 * Kval6 * Kval4 - 0.2 * (Kval1 * Kval6 * Kval4)
         End If
-        txtValOP2.Text = CType(valOp2, Double)
+        txtValOP2.Text = valOp2
         ' Cross-section of one conductor in square inches, about 0.1662 for 4/0.
         valOp5 = 0.0000007854 * Kval1
         ' Same product without the 20% reduction. The maximum length below is computed from this
@@ -986,12 +986,12 @@ Partial Public Class frm4WireTension
         ' Aluminum gives about 6366.2 / friction. Double division does not throw, so a friction of
         ' 0 yields Infinity and 0 over 0 yields NaN.
         valOp7 = valOp3 / valOp4
-        txtValOP3.Text = CType(valOp7, Double)
+        txtValOP3.Text = valOp7
         ' valOp4 is reused here for the pulling tension, so valOp7 has to be computed from its
         ' earlier value first. Tension is length × weight per foot including the multiplier ×
         ' friction, e.g. 100 ft × 0.8002 lb/ft × 0.5 ≈ 40.01 lb.
         valOp4 = (Kval7 * valOp1) * Kval2
-        txtValOP4.Text = CType(valOp4, Double)
+        txtValOP4.Text = valOp4
 
 
         ' The hint appears only when Calc is pressed from the Input tab.

@@ -73,7 +73,7 @@ Partial Public Class frmMain
         ' The members are set before the source: binding picks the first group, and its handler
         ' reads SelectedValue as the GID.
         cbGroup.DisplayMember = "GrpName"
-        cbGroup.ValueMember = "GID".ToString
+        cbGroup.ValueMember = "GID"
         cbGroup.DataSource = ds.Tables("tbl_Category")
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public Class frmMain
         ds = New DataSet("tbl_Category")
         da.Fill(ds, "tbl_Category")
         lstMain.DisplayMember = "Title"
-        lstMain.ValueMember = "ID".ToString
+        lstMain.ValueMember = "ID"
         lstMain.DataSource = ds.Tables("tbl_Category")
         ' This prompt keeps cbGroup.Text non-empty, so the "Group is not Selected" checks in
         ' mainlaunch_Click pass after any group change.
@@ -117,7 +117,7 @@ Partial Public Class frmMain
             ' ID stays the value member, so SelectedValue now carries a tbConstMenu ID, which
             ' mainlaunch_Click looks up while flap is 5.
             lstMain.DisplayMember = "formtitle"
-            lstMain.ValueMember = "ID".ToString
+            lstMain.ValueMember = "ID"
             lstMain.DataSource = ds1.Tables("tbl_Category1")
             cbGroup.Text = "Select a Group"
             Exit Sub
