@@ -10,7 +10,7 @@ Partial Public Class FrmConstperiodic
 
     End Sub
 
-    Dim count As String
+    Dim index As String
     Private Sub cbochem_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbochem.SelectedIndexChanged
         Try
             If registry.selection = 1 Then
@@ -49,7 +49,7 @@ Partial Public Class FrmConstperiodic
                 rec1.Open("select * from dbConstMech_Prop_Met_SI where Material ='" & chemname.Replace("'", "''") & "'", con)
                 If rec1.EOF <> True Then
                     ' Each list gets exactly one entry per row, in recordset order. Item n in
-                    ' every list therefore belongs to the same record, which method relies on.
+                    ' every list therefore belongs to the same record, which SelectSameRow relies on.
                     ' Field 0 is skipped. This table fills cboType and cboval0 to cboval9 from
                     ' fields 1 to 11.
                     While rec1.EOF <> True
@@ -125,43 +125,43 @@ Partial Public Class FrmConstperiodic
                 Try
                     ' For these selections, choosing a chemical only moves the other lists to the
                     ' same row index.
-                    count = cbochem.SelectedIndex.ToString
-                    method()
+                    index = cbochem.SelectedIndex.ToString
+                    SelectSameRow()
                 Catch
                 End Try
             End If
             If registry.selection = 4 Then
                 Try
-                    count = cbochem.SelectedIndex.ToString
-                    method()
+                    index = cbochem.SelectedIndex.ToString
+                    SelectSameRow()
                 Catch
                 End Try
             End If
             If registry.selection = 5 Then
                 Try
-                    count = cbochem.SelectedIndex.ToString
-                    method()
+                    index = cbochem.SelectedIndex.ToString
+                    SelectSameRow()
                 Catch
                 End Try
             End If
             If registry.selection = 6 Then
                 Try
-                    count = cbochem.SelectedIndex.ToString
-                    method()
+                    index = cbochem.SelectedIndex.ToString
+                    SelectSameRow()
                 Catch
                 End Try
             End If
             If registry.selection = 7 Then
                 Try
-                    count = cbochem.SelectedIndex.ToString
-                    method()
+                    index = cbochem.SelectedIndex.ToString
+                    SelectSameRow()
                 Catch
                 End Try
             End If
             If registry.selection = 8 Then
                 Try
-                    count = cbochem.SelectedIndex.ToString
-                    method()
+                    index = cbochem.SelectedIndex.ToString
+                    SelectSameRow()
                 Catch
                 End Try
             End If
@@ -187,15 +187,15 @@ Partial Public Class FrmConstperiodic
                 Try
                     ' In tables 1 and 2, the Type list identifies the row, so choosing a type
                     ' moves every value list to that record.
-                    count = cboType.SelectedIndex.ToString
-                    method()
+                    index = cboType.SelectedIndex.ToString
+                    SelectSameRow()
                 Catch
                 End Try
             End If
             If registry.selection = 2 Then
                 Try
-                    count = cboType.SelectedIndex.ToString
-                    method()
+                    index = cboType.SelectedIndex.ToString
+                    SelectSameRow()
                 Catch
                 End Try
             End If
@@ -215,17 +215,17 @@ Partial Public Class FrmConstperiodic
     Private Sub cboval0_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval0.SelectedIndexChanged
         Try
             ' Every value list has a handler like this one. It takes the picked row and passes it
-            ' to method so that all lists follow.
-            count = cboval0.SelectedIndex.ToString
-            method()
+            ' to SelectSameRow so that all lists follow.
+            index = cboval0.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval1.SelectedIndexChanged
         Try
-            count = cboval1.SelectedIndex.ToString
-            method()
+            index = cboval1.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
 
@@ -233,32 +233,32 @@ Partial Public Class FrmConstperiodic
 
     Private Sub cboval2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval2.SelectedIndexChanged
         Try
-            count = cboval2.SelectedIndex.ToString
-            method()
+            index = cboval2.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval3.SelectedIndexChanged
         Try
-            count = cboval3.SelectedIndex.ToString
-            method()
+            index = cboval3.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval4.SelectedIndexChanged
         Try
-            count = cboval4.SelectedIndex.ToString
-            method()
+            index = cboval4.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval5.SelectedIndexChanged
         Try
-            count = cboval5.SelectedIndex.ToString
-            method()
+            index = cboval5.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
@@ -266,48 +266,48 @@ Partial Public Class FrmConstperiodic
 
     Private Sub cboval6_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval6.SelectedIndexChanged
         Try
-            count = cboval6.SelectedIndex.ToString
-            method()
+            index = cboval6.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval7_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval7.SelectedIndexChanged
         Try
-            count = cboval7.SelectedIndex.ToString
-            method()
+            index = cboval7.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval8_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval8.SelectedIndexChanged
         Try
-            count = cboval8.SelectedIndex.ToString
-            method()
+            index = cboval8.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval9_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval9.SelectedIndexChanged
         Try
-            count = cboval9.SelectedIndex.ToString
-            method()
+            index = cboval9.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval10_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval10.SelectedIndexChanged
         Try
-            count = cboval10.SelectedIndex.ToString
-            method()
+            index = cboval10.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval11_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval11.SelectedIndexChanged
         Try
-            count = cboval11.SelectedIndex.ToString
-            method()
+            index = cboval11.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
 
@@ -316,68 +316,68 @@ Partial Public Class FrmConstperiodic
 
     Private Sub cboval12_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval12.SelectedIndexChanged
         Try
-            count = cboval12.SelectedIndex.ToString
-            method()
+            index = cboval12.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
 
     End Sub
     ''' <summary>
-    ''' Copies the row index in count to every linked list, so each list shows the same database
-    ''' row. Setting SelectedIndex raises that list's own SelectedIndexChanged, which stores the
-    ''' index in count again and re-enters this method. count is a String, and it is turned back
+    ''' Copies the row index held in index to every linked list, so each list shows the same
+    ''' database row. Setting SelectedIndex raises that list's own SelectedIndexChanged, which stores
+    ''' the index again and re-enters this method. index is a String, and it is turned back
     ''' into an Integer on each assignment. An index of -1 clears the selection in every list.
     ''' </summary>
-    Private Sub method()
+    Private Sub SelectSameRow()
         If registry.selection = 1 Or registry.selection = 2 Then
             ' One Try covers all of the assignments. The first list that cannot take the index,
             ' such as one left empty for this table, throws, and the lists after it keep their old
             ' selection.
             Try
-                cboType.SelectedIndex = count
-                cboval0.SelectedIndex = count
-                cboval1.SelectedIndex = count
-                cboval2.SelectedIndex = count
-                cboval3.SelectedIndex = count
-                cboval4.SelectedIndex = count
-                cboval5.SelectedIndex = count
-                cboval6.SelectedIndex = count
-                cboval7.SelectedIndex = count
-                cboval8.SelectedIndex = count
-                cboval9.SelectedIndex = count
-                cboval10.SelectedIndex = count
-                cboval11.SelectedIndex = count
-                cboval12.SelectedIndex = count
-                cboval13.SelectedIndex = count
-                cboval14.SelectedIndex = count
-                cboval15.SelectedIndex = count
-                cboval16.SelectedIndex = count
-                cboval17.SelectedIndex = count
+                cboType.SelectedIndex = index
+                cboval0.SelectedIndex = index
+                cboval1.SelectedIndex = index
+                cboval2.SelectedIndex = index
+                cboval3.SelectedIndex = index
+                cboval4.SelectedIndex = index
+                cboval5.SelectedIndex = index
+                cboval6.SelectedIndex = index
+                cboval7.SelectedIndex = index
+                cboval8.SelectedIndex = index
+                cboval9.SelectedIndex = index
+                cboval10.SelectedIndex = index
+                cboval11.SelectedIndex = index
+                cboval12.SelectedIndex = index
+                cboval13.SelectedIndex = index
+                cboval14.SelectedIndex = index
+                cboval15.SelectedIndex = index
+                cboval16.SelectedIndex = index
+                cboval17.SelectedIndex = index
             Catch
             End Try
         Else
             ' For selections other than 1 and 2, cbochem is itself one of the linked lists. The
             ' chemical's position is then the row index, and cboType is not synchronized.
             Try
-                cbochem.SelectedIndex = count
-                cboval0.SelectedIndex = count
-                cboval1.SelectedIndex = count
-                cboval2.SelectedIndex = count
-                cboval3.SelectedIndex = count
-                cboval4.SelectedIndex = count
-                cboval5.SelectedIndex = count
-                cboval6.SelectedIndex = count
-                cboval7.SelectedIndex = count
-                cboval8.SelectedIndex = count
-                cboval9.SelectedIndex = count
-                cboval10.SelectedIndex = count
-                cboval11.SelectedIndex = count
-                cboval12.SelectedIndex = count
-                cboval13.SelectedIndex = count
-                cboval14.SelectedIndex = count
-                cboval15.SelectedIndex = count
-                cboval16.SelectedIndex = count
-                cboval17.SelectedIndex = count
+                cbochem.SelectedIndex = index
+                cboval0.SelectedIndex = index
+                cboval1.SelectedIndex = index
+                cboval2.SelectedIndex = index
+                cboval3.SelectedIndex = index
+                cboval4.SelectedIndex = index
+                cboval5.SelectedIndex = index
+                cboval6.SelectedIndex = index
+                cboval7.SelectedIndex = index
+                cboval8.SelectedIndex = index
+                cboval9.SelectedIndex = index
+                cboval10.SelectedIndex = index
+                cboval11.SelectedIndex = index
+                cboval12.SelectedIndex = index
+                cboval13.SelectedIndex = index
+                cboval14.SelectedIndex = index
+                cboval15.SelectedIndex = index
+                cboval16.SelectedIndex = index
+                cboval17.SelectedIndex = index
             Catch
             End Try
         End If
@@ -402,40 +402,40 @@ Partial Public Class FrmConstperiodic
 
     Private Sub cboval13_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval13.SelectedIndexChanged
         Try
-            count = cboval13.SelectedIndex.ToString
-            method()
+            index = cboval13.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval14_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval14.SelectedIndexChanged
         Try
-            count = cboval14.SelectedIndex.ToString
-            method()
+            index = cboval14.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval15_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval15.SelectedIndexChanged
         Try
-            count = cboval15.SelectedIndex.ToString
-            method()
+            index = cboval15.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval16_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval16.SelectedIndexChanged
         Try
-            count = cboval16.SelectedIndex.ToString
-            method()
+            index = cboval16.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub
 
     Private Sub cboval17_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboval17.SelectedIndexChanged
         Try
-            count = cboval17.SelectedIndex.ToString
-            method()
+            index = cboval17.SelectedIndex.ToString
+            SelectSameRow()
         Catch
         End Try
     End Sub

@@ -29,7 +29,7 @@ Public Class FrmMultiValues
     Private Sub cbval7_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbval7.SelectedIndexChanged
         Try
             index = cbval7.SelectedIndex.ToString
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -40,7 +40,7 @@ Public Class FrmMultiValues
         Try
             index = cbval0.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -52,7 +52,7 @@ Public Class FrmMultiValues
     ''' If a box has fewer items than the index, the assignment throws, and the Catch ends the pass
     ''' there, so boxes later in this order keep their old selection.
     ''' </summary>
-    Public Sub func()
+    Public Sub SelectSameRow()
         Try
             ' "-1" turns back into -1, which sets the box to no selection instead of failing.
             cbval0.SelectedIndex = index
@@ -77,7 +77,7 @@ Public Class FrmMultiValues
         Try
             index = cbval1.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -88,7 +88,7 @@ Public Class FrmMultiValues
         Try
             index = cbval12.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -99,7 +99,7 @@ Public Class FrmMultiValues
         Try
             index = cbval13.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -110,7 +110,7 @@ Public Class FrmMultiValues
         Try
             index = cbval2.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -121,7 +121,7 @@ Public Class FrmMultiValues
         Try
             index = cbval3.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -132,7 +132,7 @@ Public Class FrmMultiValues
         Try
             index = cbval4.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -143,7 +143,7 @@ Public Class FrmMultiValues
         Try
             index = cbval5.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -154,7 +154,7 @@ Public Class FrmMultiValues
         Try
             index = cbval6.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -166,7 +166,7 @@ Public Class FrmMultiValues
         Try
             index = cbval8.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -177,7 +177,7 @@ Public Class FrmMultiValues
         Try
             index = cbval9.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
@@ -316,7 +316,7 @@ Public Class FrmMultiValues
             Try
                 index = cbval10.SelectedIndex.ToString
 
-                Call func()
+                Call SelectSameRow()
 
             Catch
 
@@ -331,7 +331,7 @@ Public Class FrmMultiValues
         Try
             index = cbval11.SelectedIndex.ToString
 
-            Call func()
+            Call SelectSameRow()
 
         Catch
 
