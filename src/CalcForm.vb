@@ -124,7 +124,7 @@ Public Class CalcForm
 
     Dim flag As Integer
 
-    Private flap11 As String = 0
+    Private childFormOpen As String = 0
 
     Dim hp As New frmHelp
 
@@ -932,7 +932,7 @@ Public Class CalcForm
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         hp.Show()
     End Sub
 

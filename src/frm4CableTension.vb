@@ -15,7 +15,7 @@ Public Class frm4CableTension
     Dim piMenuLeft As Double
     Dim piMenuTop As Double
     Dim flgip As Integer
-    Dim flap11 As String = 0
+    Dim childFormOpen As String = 0
     Dim hp As frmHelp = New frmHelp
 
 #Region " Windows Form Designer generated code "
@@ -1193,7 +1193,7 @@ Public Class frm4CableTension
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         hp.Show()
 
     End Sub

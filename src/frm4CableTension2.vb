@@ -445,11 +445,11 @@ Public Class frm4CableTension2
     Private Sub cmdNumPad1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub
-    Dim flap11 As String = 0
+    Dim childFormOpen As String = 0
 
     Dim hp As New frmHelp
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         hp.Show()
     End Sub
 #End Region

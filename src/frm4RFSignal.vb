@@ -112,7 +112,7 @@ Public Class frm4RFSignal
 
     Dim freq As Double
     Dim fbi As Double
-    Dim flap11 As String = 0
+    Dim childFormOpen As String = 0
     Dim hp As New frmHelp
 
 
@@ -385,7 +385,7 @@ Public Class frm4RFSignal
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         hp.Show()
     End Sub
 

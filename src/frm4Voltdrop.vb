@@ -106,7 +106,7 @@ Public Class frm4Voltdrop
 
     End Sub
 
-    Dim flap11 As String = 0
+    Dim childFormOpen As String = 0
 
     Private Sub frm4Voltdrop_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -563,7 +563,7 @@ Public Class frm4Voltdrop
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         Dim fAbout As New frmAbout
         fAbout.Show()
     End Sub

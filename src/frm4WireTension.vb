@@ -133,7 +133,7 @@ Partial Public Class frm4WireTension
     Dim piMenuLeft As Double
     Dim piMenuTop As Double
     Private flgip As Integer
-    Dim flap11 As String = 0
+    Dim childFormOpen As String = 0
 
     Dim hp As New frmHelp
     ''' <summary>

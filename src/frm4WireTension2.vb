@@ -104,7 +104,7 @@ Public Class frm4WireTension2
     Dim piMenuLeft As Double
     Dim piMenuTop As Double
     Dim flgip As Integer
-    Dim flap11 As String = 0
+    Dim childFormOpen As String = 0
     Dim hp As New frmHelp
     Private Sub frm4WireTension2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Items keep the order the recordset returns them in. MenuItem1_Click turns the selected
@@ -607,7 +607,7 @@ Public Class frm4WireTension2
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         hp.Show()
     End Sub
 

@@ -4,16 +4,16 @@ Imports System.ComponentModel
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' flap is 5 while lstMain shows tbConstMenu entries and 0 while it shows tbMain formulas. The
-    ''' selection and launch handlers branch on it.
+    ''' listMode is 5 while lstMain shows tbConstMenu entries and 0 while it shows tbMain formulas.
+    ''' The selection and launch handlers branch on it.
     ''' </summary>
-    Dim flap As String
+    Dim listMode As String
     ''' <summary>
-    ''' flap11 is 1 from the moment a child form is opened until the main form is activated again,
-    ''' and Closing calls Application.Exit only while it is 0. It is declared as String, so the
-    ''' numbers assigned are stored as text and converted back in that comparison.
+    ''' childFormOpen is 1 from the moment a child form is opened until the main form is activated
+    ''' again, and Closing calls Application.Exit only while it is 0. It is declared as String, so
+    ''' the numbers assigned are stored as text and converted back in that comparison.
     ''' </summary>
-    Dim flap11 As String = 0
+    Dim childFormOpen As String = 0
     Public Val1 As Integer
     Public BVal1 As Integer
 
@@ -44,11 +44,11 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' flap11 is set before the form is shown. The main form's Closing handler then does not exit
-    ''' the application until frmMain is activated again.
+    ''' childFormOpen is set before the form is shown. The main form's Closing handler then does not
+    ''' exit the application until frmMain is activated again.
     ''' </summary>
     Private Sub MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        flap11 = 1
+        childFormOpen = 1
         Dim ob As New frmMxCalc()
         ob.Show()
     End Sub
@@ -78,9 +78,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cbGroup_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbGroup.SelectedIndexChanged
-        ' flap is cleared before lstMain is rebound. Binding raises lstMain.SelectedIndexChanged,
-        ' which uses flap to choose the table for the title.
-        flap = 0
+        ' listMode is cleared before lstMain is rebound. Binding raises
+        ' lstMain.SelectedIndexChanged, which uses listMode to choose the table for the title.
+        listMode = 0
         Dim da As InTheHand.Data.Adoce.AdoceDataAdapter
         Dim ds As DataSet
         Dim GID As String
@@ -102,9 +102,9 @@ Partial Public Class frmMain
         ' the formula query returns nothing.
         If lstMain.Items.Count > 0 Then
         Else
-            ' flap is set to 5 before the rebinding below for the same reason. The title lookup
+            ' listMode is set to 5 before the rebinding below for the same reason. The title lookup
             ' and mainlaunch_Click then read tbConstMenu.
-            flap = 5
+            listMode = 5
             Dim da1 As InTheHand.Data.Adoce.AdoceDataAdapter
             Dim ds1 As DataSet
 
@@ -115,7 +115,7 @@ Partial Public Class frmMain
             ds1 = New DataSet("tbl_Category1")
             da1.Fill(ds1, "tbl_Category1")
             ' ID stays the value member, so SelectedValue now carries a tbConstMenu ID, which
-            ' mainlaunch_Click looks up while flap is 5.
+            ' mainlaunch_Click looks up while listMode is 5.
             lstMain.DisplayMember = "formtitle"
             lstMain.ValueMember = "ID"
             lstMain.DataSource = ds1.Tables("tbl_Category1")
@@ -128,17 +128,17 @@ Partial Public Class frmMain
 
     Private Sub mainlaunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mainlaunch.Click
         ' Two Try blocks share this handler. The first opens Ohm's law (ID 793) and every
-        ' constant-table entry (flap = 5), and leaves with Exit Sub. The second handles tbMain
+        ' constant-table entry (listMode = 5), and leaves with Exit Sub. The second handles tbMain
         ' formulas. An exception in the first block is swallowed by its Catch, which ends a
         ' constant-table launch there; otherwise control drops into the second block.
         Try
             Dim rectype As String
-            Dim tab10 As String
-            Dim strInsertName2, stringnew As String
+            Dim strTableName As String
+            Dim strLastName As String
             Dim ob2 As FrmConstperiodic
-            Dim strInsertName, stringnewval As String
-            Dim stringnewval1 As String
-            flap11 = 1
+            Dim strColumnCount As String
+            Dim strMultiColumnCount As String
+            childFormOpen = 1
             ' With no selection, SelectedValue is Nothing. The ToString call then throws, and the
             ' Catch takes over.
             value = lstMain.SelectedValue.ToString
@@ -157,7 +157,7 @@ Partial Public Class frmMain
                 MsgBox("Group is not Selected", 1, "EngCalc- CYVELOR Tech")
                 Exit Sub
             Else
-                If flap = 5 Then
+                If listMode = 5 Then
                     rec4 = New InTheHand.AdoceNet.Recordset
                     rec4.Open("select * from tbConstMenu where ID='" & Replace(value, "'", "''") & "'", con)
                     ' Columns are read by position: column 7 is the record type ("p" or "v") and
@@ -166,7 +166,6 @@ Partial Public Class frmMain
                     rectype = rec4.Fields(7).Value
 
                     If rectype = "p" Then
-                        Dim ob6 As New FrmConstperiodic
                         tablename = rec4.Fields(4).Value
                         rec5 = New InTheHand.AdoceNet.Recordset
                         ' The table name from column 4 is joined into the SQL text as it is, so it
@@ -191,7 +190,6 @@ Partial Public Class frmMain
                             ' row never lands in a list.
                             rec5.MoveLast()
                             ob7.lblchem.Text = rec5.Fields(0).Value
-                            strInsertName = rec5.Fields(0).Name
                             rec6 = New InTheHand.AdoceNet.Recordset
                             rec6.Open("select * from " & tablename, con)
                             rec6.MoveLast()
@@ -237,16 +235,16 @@ Partial Public Class frmMain
                             ob7.cboval13.Visible = False
                             ' Both recordsets are reopened so each starts from the first row: rec5
                             ' feeds the lists and rec6 the captions.
-                            tab10 = rec4.Fields(4).Value
+                            strTableName = rec4.Fields(4).Value
                             rec5 = New InTheHand.AdoceNet.Recordset
-                            rec5.Open("select  * from " & tab10, con)
+                            rec5.Open("select  * from " & strTableName, con)
                             rec6 = New InTheHand.AdoceNet.Recordset
-                            rec6.Open("select  * from " & tab10, con)
-                            ' stringnewval holds the column count as a String, and each >= test
+                            rec6.Open("select  * from " & strTableName, con)
+                            ' strColumnCount holds the column count as a String, and each >= test
                             ' converts it back to a number. Columns past index 14 have no control
                             ' and are ignored.
-                            stringnewval = rec5.Fields.Count
-                            If stringnewval >= 2 Then
+                            strColumnCount = rec5.Fields.Count
+                            If strColumnCount >= 2 Then
                                 ' In VB an empty string compares equal to Nothing. This test is
                                 ' therefore false when the first row's key is empty or DBNull, and
                                 ' then no list is filled.
@@ -263,19 +261,19 @@ Partial Public Class frmMain
                                     ' the caption row and go backwards.
                                     While Not rec5.BOF
                                         ob7.cboval0.Items.Add(rec5.Fields(1).Value)
-                                        If stringnewval >= 3 Then ob7.cboval1.Items.Add(rec5.Fields(2).Value)
-                                        If stringnewval >= 4 Then ob7.cboval2.Items.Add(rec5.Fields(3).Value)
-                                        If stringnewval >= 5 Then ob7.cboval3.Items.Add(rec5.Fields(4).Value)
-                                        If stringnewval >= 6 Then ob7.cboval4.Items.Add(rec5.Fields(5).Value)
-                                        If stringnewval >= 7 Then ob7.cboval5.Items.Add(rec5.Fields(6).Value)
-                                        If stringnewval >= 8 Then ob7.cboval6.Items.Add(rec5.Fields(7).Value)
-                                        If stringnewval >= 9 Then ob7.cboval7.Items.Add(rec5.Fields(8).Value)
-                                        If stringnewval >= 10 Then ob7.cboval8.Items.Add(rec5.Fields(9).Value)
-                                        If stringnewval >= 11 Then ob7.cboval9.Items.Add(rec5.Fields(10).Value)
-                                        If stringnewval >= 12 Then ob7.cboval10.Items.Add(rec5.Fields(11).Value)
-                                        If stringnewval >= 13 Then ob7.cboval11.Items.Add(rec5.Fields(12).Value)
-                                        If stringnewval >= 14 Then ob7.cboval12.Items.Add(rec5.Fields(13).Value)
-                                        If stringnewval >= 15 Then ob7.cboval13.Items.Add(rec5.Fields(14).Value)
+                                        If strColumnCount >= 3 Then ob7.cboval1.Items.Add(rec5.Fields(2).Value)
+                                        If strColumnCount >= 4 Then ob7.cboval2.Items.Add(rec5.Fields(3).Value)
+                                        If strColumnCount >= 5 Then ob7.cboval3.Items.Add(rec5.Fields(4).Value)
+                                        If strColumnCount >= 6 Then ob7.cboval4.Items.Add(rec5.Fields(5).Value)
+                                        If strColumnCount >= 7 Then ob7.cboval5.Items.Add(rec5.Fields(6).Value)
+                                        If strColumnCount >= 8 Then ob7.cboval6.Items.Add(rec5.Fields(7).Value)
+                                        If strColumnCount >= 9 Then ob7.cboval7.Items.Add(rec5.Fields(8).Value)
+                                        If strColumnCount >= 10 Then ob7.cboval8.Items.Add(rec5.Fields(9).Value)
+                                        If strColumnCount >= 11 Then ob7.cboval9.Items.Add(rec5.Fields(10).Value)
+                                        If strColumnCount >= 12 Then ob7.cboval10.Items.Add(rec5.Fields(11).Value)
+                                        If strColumnCount >= 13 Then ob7.cboval11.Items.Add(rec5.Fields(12).Value)
+                                        If strColumnCount >= 14 Then ob7.cboval12.Items.Add(rec5.Fields(13).Value)
+                                        If strColumnCount >= 15 Then ob7.cboval13.Items.Add(rec5.Fields(14).Value)
                                         rec5.MovePrevious()
                                     End While
                                 End If
@@ -283,79 +281,79 @@ Partial Public Class frmMain
                             ' Captions are read inside a Try with an empty Catch. A failing column
                             ' stops the remaining captions, but the form is still shown.
                             Try
-                                If stringnewval >= 3 Then
+                                If strColumnCount >= 3 Then
                                     rec6.MoveLast()
                                     ob7.lblval1.Visible = True
                                     ob7.cboval1.Visible = True
                                     ob7.lblval1.Text = rec6.Fields(2).Value
                                 End If
-                                If stringnewval >= 4 Then
+                                If strColumnCount >= 4 Then
                                     rec6.MoveLast()
                                     ob7.lblval2.Visible = True
                                     ob7.cboval2.Visible = True
                                     ob7.lblval2.Text = rec6.Fields(3).Value
                                 End If
-                                If stringnewval >= 5 Then
+                                If strColumnCount >= 5 Then
                                     rec6.MoveLast()
                                     ob7.lblval3.Visible = True
                                     ob7.cboval3.Visible = True
                                     ob7.lblval3.Text = rec6.Fields(4).Value
                                 End If
-                                If stringnewval >= 6 Then
+                                If strColumnCount >= 6 Then
                                     rec6.MoveLast()
                                     ob7.lblval4.Visible = True
                                     ob7.cboval4.Visible = True
                                     ob7.lblval4.Text = rec6.Fields(5).Value
                                 End If
-                                If stringnewval >= 7 Then
+                                If strColumnCount >= 7 Then
                                     rec6.MoveLast()
                                     ob7.lblval5.Visible = True
                                     ob7.cboval5.Visible = True
                                     ob7.lblval5.Text = rec6.Fields(6).Value
                                 End If
-                                If stringnewval >= 8 Then
+                                If strColumnCount >= 8 Then
                                     rec6.MoveLast()
                                     ob7.lblval6.Visible = True
                                     ob7.cboval6.Visible = True
                                     ob7.lblval6.Text = rec6.Fields(7).Value
                                 End If
-                                If stringnewval >= 9 Then
+                                If strColumnCount >= 9 Then
                                     rec6.MoveLast()
                                     ob7.lblval7.Visible = True
                                     ob7.cboval7.Visible = True
                                     ob7.lblval7.Text = rec6.Fields(8).Value
                                 End If
-                                If stringnewval >= 10 Then
+                                If strColumnCount >= 10 Then
                                     rec6.MoveLast()
                                     ob7.lblval8.Visible = True
                                     ob7.cboval8.Visible = True
                                     ob7.lblval8.Text = rec6.Fields(9).Value
                                 End If
-                                If stringnewval >= 11 Then
+                                If strColumnCount >= 11 Then
                                     rec6.MoveLast()
                                     ob7.lblval9.Visible = True
                                     ob7.cboval9.Visible = True
                                     ob7.lblval9.Text = rec6.Fields(10).Value
                                 End If
-                                If stringnewval >= 12 Then
+                                If strColumnCount >= 12 Then
                                     rec6.MoveLast()
                                     ob7.lblval10.Visible = True
                                     ob7.cboval10.Visible = True
                                     ob7.lblval10.Text = rec6.Fields(11).Value
                                 End If
-                                If stringnewval >= 13 Then
+                                If strColumnCount >= 13 Then
                                     rec6.MoveLast()
                                     ob7.lblval11.Visible = True
                                     ob7.cboval11.Visible = True
                                     ob7.lblval11.Text = rec6.Fields(12).Value
                                 End If
-                                If stringnewval >= 14 Then
+                                If strColumnCount >= 14 Then
                                     rec6.MoveLast()
                                     ob7.lblval12.Visible = True
                                     ob7.cboval12.Visible = True
                                     ob7.lblval12.Text = rec6.Fields(13).Value
                                 End If
-                                If stringnewval >= 15 Then
+                                If strColumnCount >= 15 Then
                                     rec6.MoveLast()
                                     ob7.lblval13.Visible = True
                                     ob7.cboval13.Visible = True
@@ -391,7 +389,6 @@ Partial Public Class frmMain
                             rec5.MoveLast()
                             ob2.lblchem.Text = rec5.Fields(0).Value
                             ob2.lbltype.Text = rec5.Fields(1).Value
-                            strInsertName2 = rec5.Fields(0).Name
                             rec6 = New InTheHand.AdoceNet.Recordset
                             rec6.Open("select * from " & tablename, con)
                             rec6.MoveLast()
@@ -400,11 +397,11 @@ Partial Public Class frmMain
                             ' drops adjacent repeats only. Rows for one item have to be
                             ' contiguous, or the name appears twice.
                             While Not rec6.BOF()
-                                ' stringnew starts as Nothing, which equals an empty string here,
+                                ' strLastName starts as Nothing, which equals an empty string here,
                                 ' so an empty name on the first row walked is not added.
-                                If stringnew <> rec6.Fields(0).Value.ToString Then
+                                If strLastName <> rec6.Fields(0).Value.ToString Then
                                     ob2.cbochem.Items.Add(rec6.Fields(0).Value)
-                                    stringnew = rec6.Fields(0).Value.ToString
+                                    strLastName = rec6.Fields(0).Value.ToString
                                 End If
                                 rec6.MovePrevious()
                             End While
@@ -438,15 +435,15 @@ Partial Public Class frmMain
                             ob2.cboval11.Visible = False
                             ob2.cboval12.Visible = False
                             ob2.cboval13.Visible = False
-                            tab10 = rec4.Fields(4).Value
+                            strTableName = rec4.Fields(4).Value
                             rec5 = New InTheHand.AdoceNet.Recordset
-                            rec5.Open("select  * from " & tab10, con)
+                            rec5.Open("select  * from " & strTableName, con)
                             rec6 = New InTheHand.AdoceNet.Recordset
-                            rec6.Open("select  * from " & tab10, con)
-                            stringnewval = rec5.Fields.Count
+                            rec6.Open("select  * from " & strTableName, con)
+                            strColumnCount = rec5.Fields.Count
                             ' At least both key columns plus one value column must exist before
                             ' the first caption is read.
-                            If stringnewval >= 3 Then
+                            If strColumnCount >= 3 Then
                                 If rec5.Fields(0).Value.ToString <> Nothing Then
                                     ob2.lblval0.Visible = True
                                     ob2.cboval0.Visible = True
@@ -463,80 +460,80 @@ Partial Public Class frmMain
                                 ' Offsets here are one higher than in the single-key branch.
                                 ' lblval1 reads column 3, and with 16 columns lblval13 reads
                                 ' column 15.
-                                If stringnewval >= 4 Then
+                                If strColumnCount >= 4 Then
                                     rec6.MoveLast()
                                     ob2.lblval1.Visible = True
                                     ob2.cboval1.Visible = True
                                     ob2.lblval1.Text = rec6.Fields(3).Value
                                 End If
-                                If stringnewval >= 5 Then
+                                If strColumnCount >= 5 Then
                                     rec6.MoveLast()
                                     ob2.lblval2.Visible = True
                                     ob2.cboval2.Visible = True
                                     ob2.lblval2.Text = rec6.Fields(4).Value
                                 End If
-                                If stringnewval >= 6 Then
+                                If strColumnCount >= 6 Then
                                     rec6.MoveLast()
                                     ob2.lblval3.Visible = True
                                     ob2.cboval3.Visible = True
                                     ob2.lblval3.Text = rec6.Fields(5).Value
                                 End If
-                                If stringnewval >= 7 Then
+                                If strColumnCount >= 7 Then
                                     rec6.MoveLast()
                                     ob2.lblval4.Visible = True
                                     ob2.cboval4.Visible = True
                                     ob2.lblval4.Text = rec6.Fields(6).Value
                                 End If
-                                If stringnewval >= 8 Then
+                                If strColumnCount >= 8 Then
                                     rec6.MoveLast()
                                     ob2.lblval5.Visible = True
                                     ob2.cboval5.Visible = True
                                     ob2.lblval5.Text = rec6.Fields(7).Value
                                 End If
-                                If stringnewval >= 9 Then
+                                If strColumnCount >= 9 Then
                                     rec6.MoveLast()
                                     ob2.lblval6.Visible = True
                                     ob2.cboval6.Visible = True
                                     ob2.lblval6.Text = rec6.Fields(8).Value
                                 End If
-                                If stringnewval >= 10 Then
+                                If strColumnCount >= 10 Then
                                     rec6.MoveLast()
                                     ob2.lblval7.Visible = True
                                     ob2.cboval7.Visible = True
                                     ob2.lblval7.Text = rec6.Fields(9).Value
                                 End If
-                                If stringnewval >= 11 Then
+                                If strColumnCount >= 11 Then
                                     rec6.MoveLast()
                                     ob2.lblval8.Visible = True
                                     ob2.cboval8.Visible = True
                                     ob2.lblval8.Text = rec6.Fields(10).Value
                                 End If
-                                If stringnewval >= 12 Then
+                                If strColumnCount >= 12 Then
                                     rec6.MoveLast()
                                     ob2.lblval9.Visible = True
                                     ob2.cboval9.Visible = True
                                     ob2.lblval9.Text = rec6.Fields(11).Value
                                 End If
-                                If stringnewval >= 13 Then
+                                If strColumnCount >= 13 Then
                                     rec6.MoveLast()
 
                                     ob2.lblval10.Visible = True
                                     ob2.cboval10.Visible = True
                                     ob2.lblval10.Text = rec6.Fields(12).Value
                                 End If
-                                If stringnewval >= 14 Then
+                                If strColumnCount >= 14 Then
                                     rec6.MoveLast()
                                     ob2.lblval11.Visible = True
                                     ob2.cboval11.Visible = True
                                     ob2.lblval11.Text = rec6.Fields(13).Value
                                 End If
-                                If stringnewval >= 15 Then
+                                If strColumnCount >= 15 Then
                                     rec6.MoveLast()
                                     ob2.lblval12.Visible = True
                                     ob2.cboval12.Visible = True
                                     ob2.lblval12.Text = rec6.Fields(14).Value
                                 End If
-                                If stringnewval >= 16 Then
+                                If strColumnCount >= 16 Then
                                     rec6.MoveLast()
                                     ob2.lblval13.Visible = True
                                     ob2.cboval13.Visible = True
@@ -584,15 +581,15 @@ Partial Public Class frmMain
                             ob27.cbval12.Visible = False
                             ob27.cbval13.Visible = False
 
-                            tab10 = rec4.Fields(4).Value
+                            strTableName = rec4.Fields(4).Value
                             rec5 = New InTheHand.AdoceNet.Recordset
-                            rec5.Open("select  * from " & tab10, con)
+                            rec5.Open("select  * from " & strTableName, con)
                             rec6 = New InTheHand.AdoceNet.Recordset
-                            rec6.Open("select  * from " & tab10, con)
-                            stringnewval1 = rec5.Fields.Count
+                            rec6.Open("select  * from " & strTableName, con)
+                            strMultiColumnCount = rec5.Fields.Count
                             ' Column 0 counts as a value here, so even a one-column table shows
                             ' one label and one list.
-                            If stringnewval1 >= 1 Then
+                            If strMultiColumnCount >= 1 Then
                                 If rec5.Fields(0).Value.ToString <> Nothing Then
                                     ob27.lblValues1.Visible = True
                                     ob27.cbval0.Visible = True
@@ -602,122 +599,122 @@ Partial Public Class frmMain
                                     rec5.MovePrevious()
                                     While Not rec5.BOF
                                         ob27.cbval0.Items.Add(rec5.Fields(0).Value)
-                                        If stringnewval1 >= 2 Then
+                                        If strMultiColumnCount >= 2 Then
                                             ob27.cbval1.Items.Add(rec5.Fields(1).Value)
                                         End If
-                                        If stringnewval1 >= 3 Then
+                                        If strMultiColumnCount >= 3 Then
                                             ob27.cbval2.Items.Add(rec5.Fields(2).Value)
                                         End If
-                                        If stringnewval1 >= 4 Then
+                                        If strMultiColumnCount >= 4 Then
                                             ob27.cbval3.Items.Add(rec5.Fields(3).Value)
                                         End If
-                                        If stringnewval1 >= 5 Then
+                                        If strMultiColumnCount >= 5 Then
                                             ob27.cbval4.Items.Add(rec5.Fields(4).Value)
                                         End If
-                                        If stringnewval1 >= 6 Then
+                                        If strMultiColumnCount >= 6 Then
                                             ob27.cbval5.Items.Add(rec5.Fields(5).Value)
                                         End If
-                                        If stringnewval1 >= 7 Then
+                                        If strMultiColumnCount >= 7 Then
                                             ob27.cbval6.Items.Add(rec5.Fields(6).Value)
                                         End If
-                                        If stringnewval1 >= 8 Then
+                                        If strMultiColumnCount >= 8 Then
                                             ob27.cbval7.Items.Add(rec5.Fields(7).Value)
                                         End If
-                                        If stringnewval1 >= 9 Then
+                                        If strMultiColumnCount >= 9 Then
                                             ob27.cbval8.Items.Add(rec5.Fields(8).Value)
                                         End If
-                                        If stringnewval1 >= 10 Then
+                                        If strMultiColumnCount >= 10 Then
                                             ob27.cbval9.Items.Add(rec5.Fields(9).Value)
                                         End If
-                                        If stringnewval1 >= 11 Then
+                                        If strMultiColumnCount >= 11 Then
                                             ob27.cbval10.Items.Add(rec5.Fields(10).Value)
                                         End If
-                                        If stringnewval1 >= 12 Then
+                                        If strMultiColumnCount >= 12 Then
                                             ob27.cbval11.Items.Add(rec5.Fields(11).Value)
                                         End If
-                                        If stringnewval1 >= 13 Then
+                                        If strMultiColumnCount >= 13 Then
                                             ob27.cbval12.Items.Add(rec5.Fields(12).Value)
                                         End If
-                                        If stringnewval1 >= 14 Then
+                                        If strMultiColumnCount >= 14 Then
                                             ob27.cbval13.Items.Add(rec5.Fields(13).Value)
                                         End If
                                         rec5.MovePrevious()
                                     End While
                                 End If
                             End If
-                            If stringnewval1 >= 2 Then
+                            If strMultiColumnCount >= 2 Then
                                 rec6.MoveLast()
                                 ob27.lblValues2.Visible = True
                                 ob27.cbval1.Visible = True
                                 ob27.lblValues2.Text = rec6.Fields(1).Value
                             End If
-                            If stringnewval1 >= 3 Then
+                            If strMultiColumnCount >= 3 Then
                                 rec6.MoveLast()
                                 ob27.lblValues3.Visible = True
                                 ob27.cbval2.Visible = True
                                 ob27.lblValues3.Text = rec6.Fields(2).Value
                             End If
-                            If stringnewval1 >= 4 Then
+                            If strMultiColumnCount >= 4 Then
                                 rec6.MoveLast()
                                 ob27.lblValues4.Visible = True
                                 ob27.cbval3.Visible = True
                                 ob27.lblValues4.Text = rec6.Fields(3).Value
                             End If
-                            If stringnewval1 >= 5 Then
+                            If strMultiColumnCount >= 5 Then
                                 rec6.MoveLast()
                                 ob27.lblValues5.Visible = True
                                 ob27.cbval4.Visible = True
                                 ob27.lblValues5.Text = rec6.Fields(4).Value
                             End If
-                            If stringnewval1 >= 6 Then
+                            If strMultiColumnCount >= 6 Then
                                 rec6.MoveLast()
                                 ob27.lblValues6.Visible = True
                                 ob27.cbval5.Visible = True
                                 ob27.lblValues6.Text = rec6.Fields(5).Value
                             End If
-                            If stringnewval1 >= 7 Then
+                            If strMultiColumnCount >= 7 Then
                                 rec6.MoveLast()
                                 ob27.lblValues7.Visible = True
                                 ob27.cbval6.Visible = True
                                 ob27.lblValues7.Text = rec6.Fields(6).Value
                             End If
-                            If stringnewval1 >= 8 Then
+                            If strMultiColumnCount >= 8 Then
                                 rec6.MoveLast()
                                 ob27.lblValues8.Visible = True
                                 ob27.cbval7.Visible = True
                                 ob27.lblValues8.Text = rec6.Fields(7).Value
                             End If
-                            If stringnewval1 >= 9 Then
+                            If strMultiColumnCount >= 9 Then
                                 rec6.MoveLast()
                                 ob27.lblValues9.Visible = True
                                 ob27.cbval8.Visible = True
                                 ob27.lblValues9.Text = rec6.Fields(8).Value
                             End If
-                            If stringnewval1 >= 10 Then
+                            If strMultiColumnCount >= 10 Then
                                 rec6.MoveLast()
                                 ob27.lblValues10.Visible = True
                                 ob27.cbval9.Visible = True
                                 ob27.lblValues10.Text = rec6.Fields(9).Value
                             End If
-                            If stringnewval1 >= 11 Then
+                            If strMultiColumnCount >= 11 Then
                                 rec6.MoveLast()
                                 ob27.lblValues11.Visible = True
                                 ob27.cbval10.Visible = True
                                 ob27.lblValues11.Text = rec6.Fields(10).Value
                             End If
-                            If stringnewval1 >= 12 Then
+                            If strMultiColumnCount >= 12 Then
                                 rec6.MoveLast()
                                 ob27.lblValues12.Visible = True
                                 ob27.cbval11.Visible = True
                                 ob27.lblValues12.Text = rec6.Fields(11).Value
                             End If
-                            If stringnewval1 >= 13 Then
+                            If strMultiColumnCount >= 13 Then
                                 rec6.MoveLast()
                                 ob27.lblValues13.Visible = True
                                 ob27.cbval12.Visible = True
                                 ob27.lblValues13.Text = rec6.Fields(12).Value
                             End If
-                            If stringnewval1 >= 14 Then
+                            If strMultiColumnCount >= 14 Then
                                 rec6.MoveLast()
                                 ob27.lblValues14.Visible = True
                                 ob27.cbval13.Visible = True
@@ -758,13 +755,13 @@ Partial Public Class frmMain
                         ob228.cbval11.Visible = False
                         ob228.cbval12.Visible = False
                         ob228.cbval13.Visible = False
-                        tab10 = rec4.Fields(4).Value
+                        strTableName = rec4.Fields(4).Value
                         rec5 = New InTheHand.AdoceNet.Recordset
-                        rec5.Open("select  * from " & tab10, con)
+                        rec5.Open("select  * from " & strTableName, con)
                         rec6 = New InTheHand.AdoceNet.Recordset
-                        rec6.Open("select  * from " & tab10, con)
-                        stringnewval = rec5.Fields.Count
-                        If stringnewval >= 1 Then
+                        rec6.Open("select  * from " & strTableName, con)
+                        strColumnCount = rec5.Fields.Count
+                        If strColumnCount >= 1 Then
                             If rec5.Fields(0).Value.ToString <> Nothing Then
                                 ob228.lblValues1.Visible = True
                                 ob228.cbval0.Visible = True
@@ -774,123 +771,123 @@ Partial Public Class frmMain
                                 rec5.MovePrevious()
                                 While Not rec5.BOF()
                                     ob228.cbval0.Items.Add(rec5.Fields(0).Value)
-                                    If stringnewval >= 2 Then
+                                    If strColumnCount >= 2 Then
                                         ob228.cbval1.Items.Add(rec5.Fields(1).Value)
                                     End If
-                                    If stringnewval >= 3 Then
+                                    If strColumnCount >= 3 Then
                                         ob228.cbval2.Items.Add(rec5.Fields(2).Value)
                                     End If
-                                    If stringnewval >= 4 Then
+                                    If strColumnCount >= 4 Then
                                         ob228.cbval3.Items.Add(rec5.Fields(3).Value)
                                     End If
-                                    If stringnewval >= 5 Then
+                                    If strColumnCount >= 5 Then
                                         ob228.cbval4.Items.Add(rec5.Fields(4).Value)
                                     End If
-                                    If stringnewval >= 6 Then
+                                    If strColumnCount >= 6 Then
                                         ob228.cbval5.Items.Add(rec5.Fields(5).Value)
                                     End If
-                                    If stringnewval >= 7 Then
+                                    If strColumnCount >= 7 Then
                                         ob228.cbval6.Items.Add(rec5.Fields(6).Value)
                                     End If
-                                    If stringnewval >= 8 Then
+                                    If strColumnCount >= 8 Then
                                         ob228.cbval7.Items.Add(rec5.Fields(7).Value)
                                     End If
-                                    If stringnewval >= 9 Then
+                                    If strColumnCount >= 9 Then
                                         ob228.cbval8.Items.Add(rec5.Fields(8).Value)
                                     End If
-                                    If stringnewval >= 10 Then
+                                    If strColumnCount >= 10 Then
                                         ob228.cbval9.Items.Add(rec5.Fields(9).Value)
                                     End If
-                                    If stringnewval >= 11 Then
+                                    If strColumnCount >= 11 Then
                                         ob228.cbval10.Items.Add(rec5.Fields(10).Value)
                                     End If
-                                    If stringnewval >= 12 Then
+                                    If strColumnCount >= 12 Then
                                         ob228.cbval11.Items.Add(rec5.Fields(11).Value)
                                     End If
-                                    If stringnewval >= 13 Then
+                                    If strColumnCount >= 13 Then
                                         ob228.cbval12.Items.Add(rec5.Fields(12).Value)
                                     End If
 
-                                    If stringnewval >= 14 Then
+                                    If strColumnCount >= 14 Then
                                         ob228.cbval13.Items.Add(rec5.Fields(13).Value)
                                     End If
                                     rec5.MovePrevious()
                                 End While
                             End If
                         End If
-                        If stringnewval >= 2 Then
+                        If strColumnCount >= 2 Then
                             rec6.MoveLast()
                             ob228.lblValues2.Visible = True
                             ob228.cbval1.Visible = True
                             ob228.lblValues2.Text = rec6.Fields(1).Value
                         End If
-                        If stringnewval >= 3 Then
+                        If strColumnCount >= 3 Then
                             rec6.MoveLast()
                             ob228.lblValues3.Visible = True
                             ob228.cbval2.Visible = True
                             ob228.lblValues3.Text = rec6.Fields(2).Value
                         End If
-                        If stringnewval >= 4 Then
+                        If strColumnCount >= 4 Then
                             rec6.MoveLast()
                             ob228.lblValues4.Visible = True
                             ob228.cbval3.Visible = True
                             ob228.lblValues4.Text = rec6.Fields(3).Value
                         End If
-                        If stringnewval >= 5 Then
+                        If strColumnCount >= 5 Then
                             rec6.MoveLast()
                             ob228.lblValues5.Visible = True
                             ob228.cbval4.Visible = True
                             ob228.lblValues5.Text = rec6.Fields(4).Value
                         End If
-                        If stringnewval >= 6 Then
+                        If strColumnCount >= 6 Then
                             rec6.MoveLast()
                             ob228.lblValues6.Visible = True
                             ob228.cbval5.Visible = True
                             ob228.lblValues6.Text = rec6.Fields(5).Value
                         End If
-                        If stringnewval >= 7 Then
+                        If strColumnCount >= 7 Then
                             rec6.MoveLast()
                             ob228.lblValues7.Visible = True
                             ob228.cbval6.Visible = True
                             ob228.lblValues7.Text = rec6.Fields(6).Value
                         End If
-                        If stringnewval >= 8 Then
+                        If strColumnCount >= 8 Then
                             rec6.MoveLast()
                             ob228.lblValues8.Visible = True
                             ob228.cbval7.Visible = True
                             ob228.lblValues8.Text = rec6.Fields(7).Value
                         End If
-                        If stringnewval >= 9 Then
+                        If strColumnCount >= 9 Then
                             rec6.MoveLast()
                             ob228.lblValues9.Visible = True
                             ob228.cbval8.Visible = True
                             ob228.lblValues9.Text = rec6.Fields(8).Value
                         End If
-                        If stringnewval >= 10 Then
+                        If strColumnCount >= 10 Then
                             rec6.MoveLast()
                             ob228.lblValues10.Visible = True
                             ob228.cbval9.Visible = True
                             ob228.lblValues10.Text = rec6.Fields(9).Value
                         End If
-                        If stringnewval >= 11 Then
+                        If strColumnCount >= 11 Then
                             rec6.MoveLast()
                             ob228.lblValues11.Visible = True
                             ob228.cbval10.Visible = True
                             ob228.lblValues11.Text = rec6.Fields(10).Value
                         End If
-                        If stringnewval >= 12 Then
+                        If strColumnCount >= 12 Then
                             rec6.MoveLast()
                             ob228.lblValues12.Visible = True
                             ob228.cbval11.Visible = True
                             ob228.lblValues12.Text = rec6.Fields(11).Value
                         End If
-                        If stringnewval >= 13 Then
+                        If strColumnCount >= 13 Then
                             rec6.MoveLast()
                             ob228.lblValues13.Visible = True
                             ob228.cbval12.Visible = True
                             ob228.lblValues13.Text = rec6.Fields(12).Value
                         End If
-                        If stringnewval >= 14 Then
+                        If strColumnCount >= 14 Then
                             rec6.MoveLast()
                             ob228.lblValues14.Visible = True
                             ob228.cbval13.Visible = True
@@ -906,10 +903,10 @@ Partial Public Class frmMain
             End If
         Catch
             ' A tbConstMenu ID is no tbMain ID, so a failed constant launch goes no further.
-            If flap = 5 Then Exit Sub
+            If listMode = 5 Then Exit Sub
         End Try
         ' This point is reached for tbMain formulas, and also when the first block threw on one.
-        flap11 = 1
+        childFormOpen = 1
         Try
             ' lblDisplay is filled by lstMain_SelectedIndexChanged and starts with the designer
             ' prompt, so this check fails only when the box has been emptied.
@@ -1408,7 +1405,7 @@ Partial Public Class frmMain
     End Function
 
     ''' <summary>
-    ''' The caption in lblDisplay comes from column 2 of whichever table flap selects.
+    ''' The caption in lblDisplay comes from column 2 of whichever table listMode selects.
     ''' mainlaunch_Click later copies it into the form titles.
     ''' </summary>
     Private Sub lstMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstMain.SelectedIndexChanged
@@ -1416,7 +1413,7 @@ Partial Public Class frmMain
         ' A list rebound to no rows has no selected value and no title to show.
         If lstMain.SelectedValue Is Nothing Then Exit Sub
         str10 = lstMain.SelectedValue.ToString
-        If flap = 5 Then
+        If listMode = 5 Then
             rec1 = New InTheHand.AdoceNet.Recordset
             rec1.Open("select * from tbConstMenu where ID =  '" & Replace(str10, "'", "''") & "'", con)
             lblDisplay.Text = rec1.Fields(2).ToString
@@ -1437,7 +1434,7 @@ Partial Public Class frmMain
     ''' from the rows above it in reverse order, and adjacent repeats dropped.
     ''' </summary>
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
 
         selection = 1
         Dim ob As New FrmConstperiodic
@@ -1488,7 +1485,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         selection = 2
         rec1 = New InTheHand.AdoceNet.Recordset
         ' The brackets are needed because the table name contains a hyphen.
@@ -1567,7 +1564,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         ' The fields are reset after Show, so they override whatever the form sets while loading.
         Dim ob As New frmNew
         ob.Show()
@@ -1579,14 +1576,14 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        flap11 = 1
+        childFormOpen = 1
         Dim ob As New frmoption
         ob.Show()
 
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         Dim ob61 As New frmMxCalc()
         ob61.Show()
 
@@ -1601,12 +1598,12 @@ Partial Public Class frmMain
     ''' form exits the application.
     ''' </summary>
     Private Sub frmMain_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        flap11 = 0
+        childFormOpen = 0
 
     End Sub
 
     Private Sub MenuItem8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
-        flap11 = 1
+        childFormOpen = 1
         ' strformName is set to "a" before frmHelp is shown, the same value the formula path
         ' starts with.
         strformName = "a"
@@ -1620,14 +1617,14 @@ Partial Public Class frmMain
 
 
     Private Sub MenuItem7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        flap11 = 1
+        childFormOpen = 1
         Dim ob3b As New frmAbout
         ob3b.Show()
 
     End Sub
 
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         selection = 3
         Dim ob As New FrmConstperiodic
         ob.Label1.Text = "Physical Properties of Metals"
@@ -1690,7 +1687,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         selection = 4
         Dim ob As New FrmConstperiodic
         ob.Label1.Text = "Thermal Properties of Gases"
@@ -1750,7 +1747,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
 
         selection = 5
         Dim ob As New FrmConstperiodic
@@ -1815,7 +1812,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
 
         selection = 6
         Dim ob As New FrmConstperiodic
@@ -1877,7 +1874,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
 
         selection = 7
         Dim ob As New FrmConstperiodic
@@ -1939,12 +1936,12 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
 
     End Sub
 
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        flap11 = 1
+        childFormOpen = 1
         selection = 8
         Dim ob As New FrmConstperiodic
 
@@ -2014,10 +2011,10 @@ Partial Public Class frmMain
     ''' activated.
     ''' </summary>
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        If flap11 = 0 Then
-            ' Application.Exit closes this form again; flap11 keeps that second close from
+        If childFormOpen = 0 Then
+            ' Application.Exit closes this form again; childFormOpen keeps that second close from
             ' calling it once more.
-            flap11 = 1
+            childFormOpen = 1
             Application.Exit()
         End If
     End Sub
