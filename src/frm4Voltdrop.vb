@@ -511,10 +511,10 @@ Public Class frm4Voltdrop
         ' handler.
         flgip = 1
         bytCntrIndex1 = 1
-        Dim strPERbNo As String
-        strPERbNo = "0123456789.-"
+        Dim ValidChars As String
+        ValidChars = "0123456789.-"
         If KeyAscii > 26 Then
-            If InStr(strPERbNo, Chr(KeyAscii)) = 0 Then
+            If InStr(ValidChars, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
@@ -523,13 +523,13 @@ Public Class frm4Voltdrop
 
     Private Sub txtValues0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtValues0.KeyPress
         bytCntrIndex1 = 1
-        Dim strPERbNo As String
+        Dim ValidChars As String
 
-        strPERbNo = "0123456789.-"
+        ValidChars = "0123456789.-"
 
         KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
-            If InStr(strPERbNo, Chr(KeyAscii)) = 0 Then
+            If InStr(ValidChars, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
@@ -540,10 +540,10 @@ Public Class frm4Voltdrop
         flgip = 2
         ' Any text change in the load box points the keypad at it.
         bytCntrIndex1 = 2
-        Dim strPERbNo As String
-        strPERbNo = "0123456789.-"
+        Dim ValidChars As String
+        ValidChars = "0123456789.-"
         If KeyAscii > 26 Then
-            If InStr(strPERbNo, Chr(KeyAscii)) = 0 Then
+            If InStr(ValidChars, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If

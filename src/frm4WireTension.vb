@@ -1135,10 +1135,10 @@ Partial Public Class frm4WireTension
         flgip = 1
         ' Marks the length box as the keypad target, the same as GotFocus does.
         bytCntrIndex1 = 1
-        Dim strxx As String = "0123456789.-"
+        Dim ValidChars As String = "0123456789.-"
 
         If KeyAscii > 26 Then
-            If InStr(strxx, Chr(KeyAscii)) = 0 Then
+            If InStr(ValidChars, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If
@@ -1148,11 +1148,11 @@ Partial Public Class frm4WireTension
     Private Sub txtValues0_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtValues0.KeyPress
         ' Typing in the length box also makes it the keypad target.
         bytCntrIndex1 = 1
-        Dim strxx As String = "0123456789.-"
+        Dim ValidChars As String = "0123456789.-"
 
         KeyAscii = Asc(e.KeyChar)
         If KeyAscii > 26 Then
-            If InStr(strxx, Chr(KeyAscii)) = 0 Then
+            If InStr(ValidChars, Chr(KeyAscii)) = 0 Then
                 KeyAscii = 0
             End If
         End If

@@ -1380,21 +1380,21 @@ Partial Public Class frmMain
         ' Err.Number and is checked below.
         On Error Resume Next
         Dim lngRetVal As Integer
-        Dim lngTEST As Integer
+        Dim lngNameLen As Integer
         lngRetVal = Len(Dir(sFileName))
         If lngRetVal <> 0 Then
             FileExists = True
-            lngTEST = Len(sFileName)
+            lngNameLen = Len(sFileName)
 
         Else
             FileExists = False
         End If
-        lngTEST = Len(sFileName)
+        lngNameLen = Len(sFileName)
 
-        ' True is -1 in VB, so -(lngTEST = 0) is 1 for an empty name. The result is 0 when Dir
+        ' True is -1 in VB, so -(lngNameLen = 0) is 1 for an empty name. The result is 0 when Dir
         ' raised an error or the name is empty, and -1 otherwise. It replaces the value set from
         ' lngRetVal above.
-        If (Err.Number Or -(lngTEST = 0)) <> 0 Then
+        If (Err.Number Or -(lngNameLen = 0)) <> 0 Then
             FileExists = 0
 
         Else
@@ -1409,20 +1409,20 @@ Partial Public Class frmMain
     ''' mainlaunch_Click later copies it into the form titles.
     ''' </summary>
     Private Sub lstMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstMain.SelectedIndexChanged
-        Dim str10 As String
+        Dim strID As String
         ' A list rebound to no rows has no selected value and no title to show.
         If lstMain.SelectedValue Is Nothing Then Exit Sub
-        str10 = lstMain.SelectedValue.ToString
+        strID = lstMain.SelectedValue.ToString
         If listMode = 5 Then
             rec1 = New InTheHand.AdoceNet.Recordset
-            rec1.Open("select * from tbConstMenu where ID =  '" & Replace(str10, "'", "''") & "'", con)
+            rec1.Open("select * from tbConstMenu where ID =  '" & Replace(strID, "'", "''") & "'", con)
             lblDisplay.Text = rec1.Fields(2).ToString
             ' bytCntrIndex is set only on the constant path; the formula path leaves it unchanged.
             bytCntrIndex = 2
         Else
 
             rec1 = New InTheHand.AdoceNet.Recordset
-            rec1.Open("select * from tbMain where ID =  '" & Replace(str10, "'", "''") & "'", con)
+            rec1.Open("select * from tbMain where ID =  '" & Replace(strID, "'", "''") & "'", con)
             lblDisplay.Text = rec1.Fields(2).ToString
         End If
         ' rec1 is shared with the other handlers, each of which opens it anew before reading.
