@@ -163,7 +163,7 @@ Public Class frm4Voltdrop
         ' m, s and p are Strings holding the selected index. Each "= n" test converts back to
         ' a number. With nothing selected the index is -1, no branch matches, and Calc stops
         ' with a message below.
-        Dim amp, slen, vd, vdp, ls, v, k, ka As Double
+        Dim amp, cma, vd, vdp, ls, v, k, ka As Double
         Dim m, s, p As String
         m = cboval0.SelectedIndex
         If m = 0 Then
@@ -175,84 +175,84 @@ Public Class frm4Voltdrop
 
         s = cboval1.SelectedIndex
         If s = 0 Then
-            ' slen is the conductor area for the chosen size, in the order of cboval1. It is
+            ' cma is the conductor area for the chosen size, in the order of cboval1. It is
             ' also shown as "cma of conductor".
-            slen = 1620
+            cma = 1620
         ElseIf s = 1 Then
-            slen = 2580
+            cma = 2580
         ElseIf s = 2 Then
-            slen = 4110
+            cma = 4110
         ElseIf s = 3 Then
-            slen = 6530
+            cma = 6530
         ElseIf s = 4 Then
-            slen = 10380
+            cma = 10380
         ElseIf s = 5 Then
-            slen = 16510
+            cma = 16510
         ElseIf s = 6 Then
-            slen = 26240
+            cma = 26240
         ElseIf s = 7 Then
-            slen = 41740
+            cma = 41740
         ElseIf s = 8 Then
-            slen = 52620
+            cma = 52620
         ElseIf s = 9 Then
 
-            slen = 66360
+            cma = 66360
         ElseIf s = 10 Then
 
-            slen = 83690
+            cma = 83690
         ElseIf s = 11 Then
 
-            slen = 105600
+            cma = 105600
         ElseIf s = 12 Then
 
-            slen = 133100
+            cma = 133100
         ElseIf s = 13 Then
 
-            slen = 167800
+            cma = 167800
         ElseIf s = 14 Then
 
-            slen = 211600
+            cma = 211600
         ElseIf s = 15 Then
 
-            slen = 250000
+            cma = 250000
         ElseIf s = 16 Then
 
-            slen = 300000
+            cma = 300000
         ElseIf s = 17 Then
 
-            slen = 350000
+            cma = 350000
         ElseIf s = 18 Then
 
-            slen = 400000
+            cma = 400000
         ElseIf s = 19 Then
 
-            slen = 500000
+            cma = 500000
         ElseIf s = 20 Then
 
-            slen = 600000
+            cma = 600000
         ElseIf s = 21 Then
 
-            slen = 700000
+            cma = 700000
         ElseIf s = 22 Then
 
-            slen = 750000
+            cma = 750000
         ElseIf s = 23 Then
 
-            slen = 800000
+            cma = 800000
         ElseIf s = 24 Then
 
-            slen = 900000
+            cma = 900000
         ElseIf s = 25 Then
 
-            slen = 1000000
+            cma = 1000000
         ElseIf s = 26 Then
-            slen = 1250000
+            cma = 1250000
         ElseIf s = 27 Then
-            slen = 1500000
+            cma = 1500000
         ElseIf s = 28 Then
-            slen = 1750000
+            cma = 1750000
         ElseIf s = 29 Then
-            slen = 2000000
+            cma = 2000000
 
 
         End If
@@ -342,19 +342,19 @@ Public Class frm4Voltdrop
 
         ' The two factors of 10 cancel, so this is 2*ka*L*I*k/area. Example: copper, 12 AWG
         ' (6530), 120 V 1-phase, 100 ft, 20 A gives 2*12.5*100*20*1/6530 ≈ 7.66 V.
-        vd = (2 * ka * ls * amp * k * 10) / (slen * 10)
+        vd = (2 * ka * ls * amp * k * 10) / (cma * 10)
         ' The Double is converted to text at full precision, which is often wider than the
         ' box. That is why the GotFocus handlers below repeat the value in lblTitle.
         txtValOP0.Text = vd
 
         vdp = v - vd
         txtValOP1.Text = vdp
-        txtValOP2.Text = slen
-        Dim temp As Double
+        txtValOP2.Text = cma
+        Dim vdpercent As Double
 
         ' Equal to vd*100/v. In the example above, 7.66*100/120 ≈ 6.38 %.
-        temp = (vd * 1000) / (v * 10)
-        txtValOP3.Text = temp
+        vdpercent = (vd * 1000) / (v * 10)
+        txtValOP3.Text = vdpercent
         ' The hint appears only when Calc is pressed from the Input tab, then the form moves
         ' to the Output tab.
         If TabControl1.SelectedIndex = 0 Then
