@@ -59,6 +59,7 @@ Public Class Frm4Tests
         form.txtValues0.Text = "100"
         MessageOf(Sub() form.MenuItem1.PerformClick())
         AssertFilled(form.txtValOP0, form.txtValOP1, form.txtValOP2, form.txtValOP3, form.txtValOP4)
+        Assert.Equal("2580", form.txtValOP0.Text)
         form.MenuItem3.PerformClick()
         Assert.Equal("", form.txtValOP0.Text)
         Assert.Equal("Please enter the length as a number", MessageOf(Sub() form.MenuItem1.PerformClick()))
@@ -75,6 +76,7 @@ Public Class Frm4Tests
         form.txtValues0.Text = "100"
         MessageOf(Sub() form.MenuItem1.PerformClick())
         AssertFilled(form.txtValOP0, form.txtValOP1, form.txtValOP2, form.txtValOP3, form.txtValOP4, form.txtValOP5)
+        Assert.Equal("2580", form.txtValOP0.Text)
         form.MenuItem3.PerformClick()
         Assert.Equal("", form.txtValOP0.Text)
         Assert.Equal("Please enter the length as a number", MessageOf(Sub() form.MenuItem1.PerformClick()))
@@ -90,6 +92,7 @@ Public Class Frm4Tests
         form.txtValues0.Text = "100"
         MessageOf(Sub() form.MenuItem1.PerformClick())
         AssertFilled(form.txtValOP0, form.txtValOP1, form.txtValOP2)
+        Assert.Equal("175", form.txtValOP0.Text)
         form.MenuItem3.PerformClick()
         Assert.Equal("", form.txtValOP0.Text)
         Assert.Equal("Please enter a number and pick a sheave diameter", MessageOf(Sub() form.MenuItem1.PerformClick()))
