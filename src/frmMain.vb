@@ -137,7 +137,6 @@ Partial Public Class frmMain
             Dim strLastName As String
             Dim ob2 As FrmConstperiodic
             Dim strColumnCount As String
-            Dim strMultiColumnCount As String
             childFormOpen = 1
             ' With no selection, SelectedValue is Nothing. The ToString call then throws, and the
             ' Catch takes over.
@@ -586,10 +585,10 @@ Partial Public Class frmMain
                             rec5.Open("select  * from " & strTableName, con)
                             rec6 = New InTheHand.AdoceNet.Recordset
                             rec6.Open("select  * from " & strTableName, con)
-                            strMultiColumnCount = rec5.Fields.Count
+                            strColumnCount = rec5.Fields.Count
                             ' Column 0 counts as a value here, so even a one-column table shows
                             ' one label and one list.
-                            If strMultiColumnCount >= 1 Then
+                            If strColumnCount >= 1 Then
                                 If rec5.Fields(0).Value.ToString <> Nothing Then
                                     ob27.lblValues1.Visible = True
                                     ob27.cbval0.Visible = True
@@ -599,122 +598,122 @@ Partial Public Class frmMain
                                     rec5.MovePrevious()
                                     While Not rec5.BOF
                                         ob27.cbval0.Items.Add(rec5.Fields(0).Value)
-                                        If strMultiColumnCount >= 2 Then
+                                        If strColumnCount >= 2 Then
                                             ob27.cbval1.Items.Add(rec5.Fields(1).Value)
                                         End If
-                                        If strMultiColumnCount >= 3 Then
+                                        If strColumnCount >= 3 Then
                                             ob27.cbval2.Items.Add(rec5.Fields(2).Value)
                                         End If
-                                        If strMultiColumnCount >= 4 Then
+                                        If strColumnCount >= 4 Then
                                             ob27.cbval3.Items.Add(rec5.Fields(3).Value)
                                         End If
-                                        If strMultiColumnCount >= 5 Then
+                                        If strColumnCount >= 5 Then
                                             ob27.cbval4.Items.Add(rec5.Fields(4).Value)
                                         End If
-                                        If strMultiColumnCount >= 6 Then
+                                        If strColumnCount >= 6 Then
                                             ob27.cbval5.Items.Add(rec5.Fields(5).Value)
                                         End If
-                                        If strMultiColumnCount >= 7 Then
+                                        If strColumnCount >= 7 Then
                                             ob27.cbval6.Items.Add(rec5.Fields(6).Value)
                                         End If
-                                        If strMultiColumnCount >= 8 Then
+                                        If strColumnCount >= 8 Then
                                             ob27.cbval7.Items.Add(rec5.Fields(7).Value)
                                         End If
-                                        If strMultiColumnCount >= 9 Then
+                                        If strColumnCount >= 9 Then
                                             ob27.cbval8.Items.Add(rec5.Fields(8).Value)
                                         End If
-                                        If strMultiColumnCount >= 10 Then
+                                        If strColumnCount >= 10 Then
                                             ob27.cbval9.Items.Add(rec5.Fields(9).Value)
                                         End If
-                                        If strMultiColumnCount >= 11 Then
+                                        If strColumnCount >= 11 Then
                                             ob27.cbval10.Items.Add(rec5.Fields(10).Value)
                                         End If
-                                        If strMultiColumnCount >= 12 Then
+                                        If strColumnCount >= 12 Then
                                             ob27.cbval11.Items.Add(rec5.Fields(11).Value)
                                         End If
-                                        If strMultiColumnCount >= 13 Then
+                                        If strColumnCount >= 13 Then
                                             ob27.cbval12.Items.Add(rec5.Fields(12).Value)
                                         End If
-                                        If strMultiColumnCount >= 14 Then
+                                        If strColumnCount >= 14 Then
                                             ob27.cbval13.Items.Add(rec5.Fields(13).Value)
                                         End If
                                         rec5.MovePrevious()
                                     End While
                                 End If
                             End If
-                            If strMultiColumnCount >= 2 Then
+                            If strColumnCount >= 2 Then
                                 rec6.MoveLast()
                                 ob27.lblValues2.Visible = True
                                 ob27.cbval1.Visible = True
                                 ob27.lblValues2.Text = rec6.Fields(1).Value
                             End If
-                            If strMultiColumnCount >= 3 Then
+                            If strColumnCount >= 3 Then
                                 rec6.MoveLast()
                                 ob27.lblValues3.Visible = True
                                 ob27.cbval2.Visible = True
                                 ob27.lblValues3.Text = rec6.Fields(2).Value
                             End If
-                            If strMultiColumnCount >= 4 Then
+                            If strColumnCount >= 4 Then
                                 rec6.MoveLast()
                                 ob27.lblValues4.Visible = True
                                 ob27.cbval3.Visible = True
                                 ob27.lblValues4.Text = rec6.Fields(3).Value
                             End If
-                            If strMultiColumnCount >= 5 Then
+                            If strColumnCount >= 5 Then
                                 rec6.MoveLast()
                                 ob27.lblValues5.Visible = True
                                 ob27.cbval4.Visible = True
                                 ob27.lblValues5.Text = rec6.Fields(4).Value
                             End If
-                            If strMultiColumnCount >= 6 Then
+                            If strColumnCount >= 6 Then
                                 rec6.MoveLast()
                                 ob27.lblValues6.Visible = True
                                 ob27.cbval5.Visible = True
                                 ob27.lblValues6.Text = rec6.Fields(5).Value
                             End If
-                            If strMultiColumnCount >= 7 Then
+                            If strColumnCount >= 7 Then
                                 rec6.MoveLast()
                                 ob27.lblValues7.Visible = True
                                 ob27.cbval6.Visible = True
                                 ob27.lblValues7.Text = rec6.Fields(6).Value
                             End If
-                            If strMultiColumnCount >= 8 Then
+                            If strColumnCount >= 8 Then
                                 rec6.MoveLast()
                                 ob27.lblValues8.Visible = True
                                 ob27.cbval7.Visible = True
                                 ob27.lblValues8.Text = rec6.Fields(7).Value
                             End If
-                            If strMultiColumnCount >= 9 Then
+                            If strColumnCount >= 9 Then
                                 rec6.MoveLast()
                                 ob27.lblValues9.Visible = True
                                 ob27.cbval8.Visible = True
                                 ob27.lblValues9.Text = rec6.Fields(8).Value
                             End If
-                            If strMultiColumnCount >= 10 Then
+                            If strColumnCount >= 10 Then
                                 rec6.MoveLast()
                                 ob27.lblValues10.Visible = True
                                 ob27.cbval9.Visible = True
                                 ob27.lblValues10.Text = rec6.Fields(9).Value
                             End If
-                            If strMultiColumnCount >= 11 Then
+                            If strColumnCount >= 11 Then
                                 rec6.MoveLast()
                                 ob27.lblValues11.Visible = True
                                 ob27.cbval10.Visible = True
                                 ob27.lblValues11.Text = rec6.Fields(10).Value
                             End If
-                            If strMultiColumnCount >= 12 Then
+                            If strColumnCount >= 12 Then
                                 rec6.MoveLast()
                                 ob27.lblValues12.Visible = True
                                 ob27.cbval11.Visible = True
                                 ob27.lblValues12.Text = rec6.Fields(11).Value
                             End If
-                            If strMultiColumnCount >= 13 Then
+                            If strColumnCount >= 13 Then
                                 rec6.MoveLast()
                                 ob27.lblValues13.Visible = True
                                 ob27.cbval12.Visible = True
                                 ob27.lblValues13.Text = rec6.Fields(12).Value
                             End If
-                            If strMultiColumnCount >= 14 Then
+                            If strColumnCount >= 14 Then
                                 rec6.MoveLast()
                                 ob27.lblValues14.Visible = True
                                 ob27.cbval13.Visible = True
